@@ -46,7 +46,7 @@ Public Class frmBackupRestore
                 Try
                     'create backup file
                     Using zip As ZipFile = New ZipFile(sNewBackupFile, Console.Out)
-                        sOldFile = Application.StartupPath & "\" & "PIGData1.accdb"
+                        sOldFile = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"
                         bFileExists = File.Exists(sOldFile)
                         If bFileExists = True Then
                             ' The empty directory puts the database at the root of the archive.
@@ -113,8 +113,8 @@ Public Class frmBackupRestore
                 End Using
 
                 'copy files
-                sDatabaseOld = Application.StartupPath & "\" & "PIGData1.accdb"
-                sDatabaseBackup = Application.StartupPath & "\" & "PIGData1_Backup_Before_Restore.accdb"
+                sDatabaseOld = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"
+                sDatabaseBackup = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1_Backup_Before_Restore.accdb"
                 ' The earlier pre-restore copy is removed because File.Copy below does not
                 ' overwrite.
                 bFileExists = File.Exists(sDatabaseBackup)

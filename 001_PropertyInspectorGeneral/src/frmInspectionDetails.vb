@@ -88,6 +88,95 @@ Public Class frmInspectionDetails
 
     End Sub
 
+    ''' <summary>
+    ''' On the first call for a page it builds the section controls below the label and check box
+    ''' that LoadTabPages made (the layout of frmTempTest2), fills the condition list and wires the
+    ''' handlers. Every call then puts sComments in the template comments and the non-empty items
+    ''' in the pre-defined list. The notes and the condition are left as they are; saved notes are
+    ''' added by the caller.
+    ''' </summary>
+    Private Sub LoadInspectionScreenFields(ByVal tbpPage As Janus.Windows.UI.Tab.UITabPage, ByVal sComments As String, ByVal ParamArray sItems() As String)
+        Dim txtTempComments As TextBox = tbpPage.Controls("txtTempComments")
+        Dim lstboxPreDefined As ListBox = tbpPage.Controls("lstboxPreDefined")
+
+        ' The method runs again each time the box is checked, so the controls are built only once.
+        If lstboxPreDefined Is Nothing Then
+            AddPageControl(tbpPage, New Label, "lblCondition", "Condition", 58, 51, 0, 0)
+            AddPageControl(tbpPage, New Label, "lblTemplate", "Template", 60, 79, 0, 0)
+            AddPageControl(tbpPage, New Label, "lblComments", "Comments", 49, 95, 0, 0)
+            AddPageControl(tbpPage, New Label, "lblNotes", "Report Notes", 36, 168, 0, 0)
+            AddPageControl(tbpPage, New Label, "lblPreDefined", "Pre-Defined", 590, 79, 0, 0)
+            AddPageControl(tbpPage, New Label, "lblItems", "Items", 625, 95, 0, 0)
+            AddPageControl(tbpPage, New Label, "lblClick", "Click and Drag any Pre-Defined Items to the Comments or Notes.", 668, 54, 0, 0)
+
+            ' The conditions were loaded in Load; the list shows their descriptions.
+            Dim cboCondition As Janus.Windows.EditControls.UIComboBox = AddPageControl(tbpPage, New Janus.Windows.EditControls.UIComboBox, "cboCondition", String.Empty, 126, 48, 188, 22)
+            cboCondition.ComboStyle = Janus.Windows.EditControls.ComboStyle.DropDownList
+            For Each drCondition As DataRow In frmMain.PIGData1DataSet.Conditions.Rows
+                cboCondition.Items.Add(drCondition.Item("CondDescription").ToString)
+            Next
+
+            txtTempComments = AddPageControl(tbpPage, New TextBox, "txtTempComments", String.Empty, 126, 76, 458, 84)
+            txtTempComments.Multiline = True
+            txtTempComments.AllowDrop = True
+            AddHandler txtTempComments.TextChanged, AddressOf txtTempComments_TextChanged
+            AddHandler txtTempComments.DragDrop, AddressOf txtTempComments_DragDrop
+            AddHandler txtTempComments.DragEnter, AddressOf txtTempComments_DragEnter
+
+            Dim lstboxNotesNumbers As ListBox = AddPageControl(tbpPage, New ListBox, "lstboxNotesNumbers", String.Empty, 126, 166, 42, 324)
+            AddHandler lstboxNotesNumbers.SelectedIndexChanged, AddressOf lstboxNotesNumbers_SelectedIndexChanged
+
+            Dim lstboxNotes As ListBox = AddPageControl(tbpPage, New ListBox, "lstboxNotes", String.Empty, 174, 166, 410, 324)
+            lstboxNotes.AllowDrop = True
+            lstboxNotes.HorizontalScrollbar = True
+            AddHandler lstboxNotes.DoubleClick, AddressOf lstboxNotes_DoubleClick
+            AddHandler lstboxNotes.SelectedIndexChanged, AddressOf lstboxNotes_SelectedIndexChanged
+            AddHandler lstboxNotes.DragDrop, AddressOf lstboxNotes_DragDrop
+            AddHandler lstboxNotes.DragEnter, AddressOf lstboxNotes_DragEnter
+            AddHandler lstboxNotes.MouseDown, AddressOf lstboxNotes_MouseDown
+            AddHandler lstboxNotes.MouseMove, AddressOf lstboxNotes_MouseMove
+
+            lstboxPreDefined = AddPageControl(tbpPage, New ListBox, "lstboxPreDefined", String.Empty, 671, 73, 419, 452)
+            lstboxPreDefined.HorizontalScrollbar = True
+            AddHandler lstboxPreDefined.MouseDown, AddressOf lstboxPreDefined_MouseDown
+
+            AddHandler AddPageControl(tbpPage, New Button, "btnAdd", "&Add", 234, 498, 80, 27).Click, AddressOf btnAdd_Click
+            AddHandler AddPageControl(tbpPage, New Button, "btnEdit", "&Edit", 320, 498, 80, 27).Click, AddressOf btnEdit_Click
+            AddHandler AddPageControl(tbpPage, New Button, "btnDelete", "&Delete", 406, 498, 80, 27).Click, AddressOf btnDelete_Click
+            AddHandler AddPageControl(tbpPage, New Button, "btnPictures", "&Pictures", 500, 46, 84, 24).Click, AddressOf btnPictures_Click
+
+            ' Shown by btnPictures_Click once pictures are held; it uses the general form's check mark.
+            Dim picPicsLoaded As PictureBox = AddPageControl(tbpPage, New PictureBox, "picPicsLoaded", String.Empty, 477, 50, 20, 20)
+            picPicsLoaded.BackColor = Color.Transparent
+            picPicsLoaded.Image = frmInspectionGeneral.picCheckMark.Image
+            picPicsLoaded.Visible = False
+        End If
+
+        txtTempComments.Text = sComments
+        lstboxPreDefined.Items.Clear()
+        For Each sItem As String In sItems
+            If sItem <> String.Empty Then lstboxPreDefined.Items.Add(sItem)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Names, places and adds one control of a section page. A width of 0 makes a label that sizes
+    ''' itself to its text.
+    ''' </summary>
+    Private Function AddPageControl(ByVal tbpPage As Control, ByVal ctrl As Control, ByVal sName As String, ByVal sText As String, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer) As Control
+        ctrl.Name = sName
+        If sText <> String.Empty Then ctrl.Text = sText
+        ctrl.Location = New Point(x, y)
+        If w = 0 Then
+            ctrl.AutoSize = True
+            ctrl.BackColor = Color.Transparent
+        Else
+            ctrl.Size = New Size(w, h)
+        End If
+        tbpPage.Controls.Add(ctrl)
+        Return ctrl
+    End Function
+
 
     Private Function GetAllNodes(ByVal tree As TreeView) As List(Of TreeNode)
         Dim nodeList As New List(Of TreeNode)
@@ -433,7 +522,8 @@ Public Class frmInspectionDetails
                 'Clear out Notes Numbers listbox and re-add numbers based on number of notes count
 
                 If IsNothing(ctrl.SelectedItem) = False Then
-                    ctrl.Items.Remove(ctrl.SelectedItem)
+                    ' Removed by position, so of two equal notes the selected one goes.
+                    ctrl.Items.RemoveAt(x)
                     ' Removing at x keeps the numbers list the same length as the notes before the
                     ' numbers are rebuilt.
                     ctrl2.Items.RemoveAt(x)

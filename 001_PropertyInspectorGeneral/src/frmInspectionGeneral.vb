@@ -46,6 +46,8 @@ Public Class frmInspectionGeneral
     End Sub
 
     Private Sub ProcessNewLoad()
+        ' The prompt set cboClients.Text before SetDataBinding above, so the client is chosen again.
+        cboClients.Value = frmMain.g_SelectedClientID
         txtFeeCharged.Select()
     End Sub
 

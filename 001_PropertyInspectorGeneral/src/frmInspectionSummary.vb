@@ -198,7 +198,7 @@ Public Class frmInspectionSummary
         End If
 
         Dim TempFont As Font = New Font(cboFonts.Text, CInt(cboPointSizes.Text), txtEditText.SelectionFont.Style)
-        txtEditText.SelectionFont = New Font(TempFont.Name, CInt(cboPointSizes.SelectedItem.Text), txtEditText.Font.Style)
+        txtEditText.SelectionFont = New Font(TempFont.Name, CInt(cboPointSizes.SelectedItem.Text), TempFont.Style)
         txtEditText.Focus()
         txtEditText.Select()
         txtEditText.Select(startPos, selectionLength)

@@ -41,21 +41,23 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Rewrites only the summary, for every row whose ClientID matches.
+    ''' Rewrites only the summary of the row whose ClientID and Address1 match, as the lookup in
+    ''' SaveInspectionRoutine and the insert do.
     ''' </summary>
     Private Sub UpdateInspectionSummaryRecord()
         Try
             Using Connection As New OleDb.OleDbConnection(My.Settings.PIGData1ConnectionString)
                 Dim Command As OleDb.OleDbCommand
-                ' Summary is added first and ClientID second to match the order of the two ?
+                ' Summary is added first, then ClientID and Address1, to match the order of the ?
                 ' placeholders.
-                Command = New OleDb.OleDbCommand("UPDATE [InspSummary] SET Summary=? WHERE [ClientID]=?", Connection)
+                Command = New OleDb.OleDbCommand("UPDATE [InspSummary] SET Summary=? WHERE [ClientID]=? and [Address1]=?", Connection)
                 Command.Parameters.Add("@Summary", OleDb.OleDbType.LongVarWChar).Value = frmInspectionSummary.txtEditText.Rtf
                 Command.Parameters.AddWithValue("@ClientID", frmInspectionGeneral.txtClientID.Value)
+                Command.Parameters.AddWithValue("@Address1", frmInspectionGeneral.txtAddr1.Text)
                 Connection.Open()
 
                 Command.CommandType = CommandType.Text
-                ' If no row has this ClientID, zero rows change and no error is raised, so
+                ' If no row has this ClientID and address, zero rows change and no error is raised, so
                 ' bSaveError stays False.
                 Command.ExecuteNonQuery()
 
@@ -264,7 +266,8 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ButtonCommand3_Click(ByVal sender As Object, ByVal e As Janus.Windows.Ribbon.CommandEventArgs)
         Cursor = Cursors.WaitCursor
-        frmInspectionPictures.ShowDialog()
+        ' The cast reaches Form.ShowDialog, which the form's own ShowDialog(section, table) hides.
+        CType(frmInspectionPictures, Form).ShowDialog()
         Cursor = Cursors.Default
     End Sub
 

@@ -61,6 +61,12 @@ Partial Public Class frmMain
     ''' </summary>
     Public g_ReportPath As String = Application.StartupPath & "\Reports\"
     Public g_SelectedOutputOption As String = String.Empty
+    ' Values held (as text) in g_SelectedOutputOption. ShowReport keeps the viewer visible for VIEW.
+    Public Enum mReportOutputOption
+        VIEW
+        ADOBE = 2
+        WORD = 3
+    End Enum
     Public g_CmpName As String = String.Empty
     ''' <summary>
     ''' Fields without an initializer start at their type default. The Int32 counts are 0 and the

@@ -23,7 +23,7 @@ Public Class frmPrintActivityReport
 
         Me.Cursor = Cursors.WaitCursor
 
-        frmMain.g_SelectedOutputOption = ePrintOutput.InspectionReports
+        frmMain.g_SelectedOutputOption = frmMain.mReportOutputOption.VIEW
 
         GetCompanyName()
 

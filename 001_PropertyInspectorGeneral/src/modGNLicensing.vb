@@ -76,7 +76,7 @@ Module modGNLicensing
 
         strDecrypted = bnEncrypt.Decrypt(strLicenseValue)
         'Check value submitted in Description.
-        If InStr(strDecrypted, "^", CompareMethod.Text) <= 0 And InStr(strDecrypted, "^", CompareMethod.Text) >= Len(strDecrypted) Then
+        If InStr(strDecrypted, "^", CompareMethod.Text) <= 0 Or InStr(strDecrypted, "^", CompareMethod.Text) >= Len(strDecrypted) Then
             MsgBox("You have entered an invalid key.  Please check the key again or contact Sample Software Co. for assistance.", , "Enter License Key")
             Return False
         Else
