@@ -1,0 +1,42 @@
+' Base of the inspection program's tests: a fresh data folder and the default main window left as a passed
+' licence check would leave it (its Load, which holds the check, is never run; see shared/DESIGN.md).
+Imports System.Reflection
+Imports Janus.Windows.Ribbon
+Imports Property_Inspector_General
+
+<Apartment(Threading.ApartmentState.STA)>
+Public MustInherit Class BehindTheLicence
+    Protected ReadOnly Property Main As frmMain
+        Get
+            Return Global.Property_Inspector_General.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    <SetUp>
+    Public Sub PassedLicenceCheck()
+        DataFolder.MakeFresh()
+        Dialogs.Answer()
+        LoadAppConfig()
+        SetLicDBPath()
+        Main.g_LicNumberRuns = 30
+        Main.g_LicExpirationDate = Today.AddDays(30)
+        Main.g_LicNumLicensedWorkstations = 1
+        Main.g_LicCompanyName = "Acme Inspections"
+        Main.g_LicWorkstationID = Environment.MachineName
+        GetCompanyName()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Global.Property_Inspector_General.My.MyProject.Forms.frmMain = Nothing
+    End Sub
+
+    ' Clicks a ribbon or menu command of the main window, as the user would.
+    Protected Sub Click(command As CommandBase)
+        Dim handlers = CType(GetType(CommandBase).GetField("ClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(command), [Delegate])
+        handlers.DynamicInvoke(command, New CommandEventArgs)
+    End Sub
+End Class
