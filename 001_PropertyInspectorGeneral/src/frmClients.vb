@@ -76,7 +76,6 @@ Public Class frmClients
         Dim cn As OleDb.OleDbDataAdapter
         Dim dt As DataTable
         Dim isRowFound As Boolean
-        Dim gridEXFilterCondition As Janus.Windows.GridEX.GridEXFilterCondition
 
         Cursor = Cursors.WaitCursor
 
@@ -104,16 +103,7 @@ Public Class frmClients
             '  but doesn't fill in the fields from a database query
             frmMain.ClientsTableAdapter.Fill(frmMain.PIGData1DataSet.Clients)
 
-            gridEXFilterCondition = New Janus.Windows.GridEX.GridEXFilterCondition
-
-            ' The four conditions are ORed, so Find lands on the first row where any one of the
-            ' names matches.
-            gridEXFilterCondition.AddCondition(New Janus.Windows.GridEX.GridEXFilterCondition(Me.grdEX1.RootTable.Columns("First Name"), Janus.Windows.GridEX.ConditionOperator.Equal, frmClientsDetail.tmpFirstName1))
-            gridEXFilterCondition.AddCondition(Janus.Windows.GridEX.LogicalOperator.Or, New Janus.Windows.GridEX.GridEXFilterCondition(Me.grdEX1.RootTable.Columns("Last Name"), Janus.Windows.GridEX.ConditionOperator.Equal, frmClientsDetail.tmpLastName1))
-            gridEXFilterCondition.AddCondition(Janus.Windows.GridEX.LogicalOperator.Or, New Janus.Windows.GridEX.GridEXFilterCondition(Me.grdEX1.RootTable.Columns("FirstName2"), Janus.Windows.GridEX.ConditionOperator.Equal, frmClientsDetail.tmpFirstName2))
-            gridEXFilterCondition.AddCondition(Janus.Windows.GridEX.LogicalOperator.Or, New Janus.Windows.GridEX.GridEXFilterCondition(Me.grdEX1.RootTable.Columns("LastName2"), Janus.Windows.GridEX.ConditionOperator.Equal, frmClientsDetail.tmpLastName2))
-
-            grdEX1.Find(gridEXFilterCondition, -1, 1)
+            grdEX1.Find(grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, dt.Rows(0).Item("NewClientID"), -1, 1)
 
         Else
             ' On cancel, reselects the client remembered before the dialog. When the grid was

@@ -38,8 +38,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Sub Open()
             ' Like Access, a missing file is an error rather than a new empty database.
-            If Not IO.File.Exists(DataSource) Then Throw New InvalidOperationException("Could not find file '" & DataSource & "'.")
-            Inner = New SqliteConnection("Data Source=" & DataSource)
+            Inner = New SqliteConnection("Data Source=" & DataSource & ";FailIfMissing=True")
             Inner.Open()
         End Sub
 
