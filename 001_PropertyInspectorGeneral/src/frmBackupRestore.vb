@@ -94,8 +94,8 @@ Public Class frmBackupRestore
                 ' The restore path is used exactly as entered. Unlike backup, no ".zip" is
                 ' appended, so a typed name must include the extension.
                 sNewBackupFile = txtFileName.Text
-                sFolder = Application.StartupPath & "\Restore"
-                sDatabaseFolder = Application.StartupPath & "\Restore\PIGData1.accdb"
+                sFolder = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\Restore"
+                sDatabaseFolder = sFolder & "\PIGData1.accdb"
                 ' Deletes any database left in the Restore folder by an earlier run. Otherwise a
                 ' zip that lacks PIGData1.accdb would leave the old extracted copy to be restored
                 ' at the end.

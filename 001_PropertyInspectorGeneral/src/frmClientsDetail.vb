@@ -1,11 +1,6 @@
 Public Class frmClientsDetail
     Private FormMode As String = String.Empty
     Private tmpClientID As Long = 0
-    ' Names of the saved client, read by frmClients after an Add to find the new row.
-    Public tmpFirstName1 As String = String.Empty
-    Public tmpLastName1 As String = String.Empty
-    Public tmpFirstName2 As String = String.Empty
-    Public tmpLastName2 As String = String.Empty
     ''' <summary>
     ''' Load the Client Detail form
     ''' </summary>
@@ -35,11 +30,6 @@ Public Class frmClientsDetail
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
-
-        tmpFirstName1 = txtFirstName1.Text
-        tmpLastName1 = txtLastName1.Text
-        tmpFirstName2 = txtFirstName2.Text
-        tmpLastName2 = txtLastName2.Text
 
         If Me.FormMode = "Add" Then
             AddRecord()

@@ -18,7 +18,7 @@ Public Class frmInspectionDetails
     Private lbss As ListBoxSyncScroll
 
     Private startIndex As Long
-    Private bPicturesLoaded As Boolean = False
+    Friend bPicturesLoaded As Boolean = False
 
     Private Sub frmInspectionDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor

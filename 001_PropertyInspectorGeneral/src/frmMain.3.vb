@@ -311,10 +311,10 @@ Partial Public Class frmMain
         Next
 
         ' Need to remove and pictures not selected to be saved.
-        If frmInspectionDetails.tblPicturesDataTable.Rows.Count > 0 Then
+        If frmInspectionDetails.bPicturesLoaded Then
             ' Pictures are replaced as a whole set: every row for this client and address is
-            ' deleted, then the current table is re-inserted. When the table is empty this block
-            ' is skipped, so stored pictures stay as they were.
+            ' deleted, then the current table is re-inserted. When the pictures were never loaded
+            ' this block is skipped, so stored pictures stay as they were.
             Try
                 Using DelPicturesConnection As New OleDbConnection(My.Settings.PIGData1ConnectionString)
                     ' This table names its address column Address, not Address1.

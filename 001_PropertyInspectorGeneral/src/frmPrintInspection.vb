@@ -300,8 +300,8 @@ Public Class frmPrintInspection
             sortColumn = "Address1"
         Else
             For Each sortKey As Janus.Windows.GridEX.GridEXSortKey In grdEX1.RootTable.SortKeys
-                ' The keys compared below are column keys such as "First Name", not data field
-                ' names.
+                ' The keys compared below are column keys such as "ClientID2" (the last-name
+                ' column), not data field names.
                 sortColumn = sortKey.Column.Key  'This is the column header Name, not the DataField
                 Exit For
             Next
@@ -310,10 +310,10 @@ Public Class frmPrintInspection
         Select Case sortColumn
             Case "Address1"
                 found = grdEX1.Find(grdEX1.RootTable.Columns("Address1"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
-            Case "First Name"
-                found = grdEX1.Find(grdEX1.RootTable.Columns("First Name"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
-            Case "Last Name"
-                found = grdEX1.Find(grdEX1.RootTable.Columns("Last Name"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
+            Case "ClientID"
+                found = grdEX1.Find(grdEX1.RootTable.Columns("ClientID"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
+            Case "ClientID2"
+                found = grdEX1.Find(grdEX1.RootTable.Columns("ClientID2"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
             Case "City"
                 found = grdEX1.Find(grdEX1.RootTable.Columns("City"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
             Case "InspDate"

@@ -224,10 +224,10 @@ Public Class frmPromptOpenInspection
         Select Case sField
             Case "Address1"
                 bFound = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("Address1"), Janus.Windows.GridEX.ConditionOperator.Contains, Me.txtSearch.Text, -1, 1)
-            Case "First Name"
-                bFound = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("First Name"), Janus.Windows.GridEX.ConditionOperator.Contains, Me.txtSearch.Text, -1, 1)
-            Case "Last Name"
-                bFound = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("Last Name"), Janus.Windows.GridEX.ConditionOperator.Contains, Me.txtSearch.Text, -1, 1)
+            Case "ClientID"
+                bFound = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ClientID"), Janus.Windows.GridEX.ConditionOperator.Contains, Me.txtSearch.Text, -1, 1)
+            Case "ClientID2"
+                bFound = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ClientID2"), Janus.Windows.GridEX.ConditionOperator.Contains, Me.txtSearch.Text, -1, 1)
             Case "City"
                 bFound = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("City"), Janus.Windows.GridEX.ConditionOperator.Contains, Me.txtSearch.Text, -1, 1)
             Case "InspDate"

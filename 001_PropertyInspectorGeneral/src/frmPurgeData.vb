@@ -34,19 +34,24 @@ Public Class frmPurgeData
             Dim oleDbAdapterDelete As OleDbDataAdapter
             Dim dtbDelete As DataTable
 
-            ' Both ends are inclusive. A From date after the To date matches nothing and gives the
-            ' no-inspections message.
+            ' Both ends are inclusive: the To date counts up to its last second, as InspDate holds the
+            ' time too. A From date after the To date matches nothing and gives the no-inspections
+            ' message.
             strSqlDelete = "SELECT * FROM InspHeader WHERE InspDate>=? and InspDate<=?"
             oleDbAdapterDelete = New OleDbDataAdapter(strSqlDelete, My.Settings.PIGData1ConnectionString)
             ' OleDb binds parameters by position, not name, so these two adds must keep the order
             ' of the ? marks.
             oleDbAdapterDelete.SelectCommand.Parameters.Add("@FromDate", OleDbType.Date).Value = datpkrFromDate.Value
-            oleDbAdapterDelete.SelectCommand.Parameters.Add("@ToDate", OleDbType.Date).Value = datpkrToDate.Value
+            oleDbAdapterDelete.SelectCommand.Parameters.Add("@ToDate", OleDbType.Date).Value = datpkrToDate.Value.Date.AddDays(1).AddSeconds(-1)
             dtbDelete = New DataTable()
             ' All matches are read before any delete, so deleting rows does not disturb the loop.
             oleDbAdapterDelete.Fill(dtbDelete)
 
             If dtbDelete.Rows.Count > 0 Then
+                If MsgBox(dtbDelete.Rows.Count & " inspection(s) and all their data will be deleted. Are you sure you want to purge?", vbYesNo, "Purge Data") = vbNo Then
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
+                End If
                 Dim lngLoop As Integer
                 For lngLoop = 0 To dtbDelete.Rows.Count - 1
                     Try

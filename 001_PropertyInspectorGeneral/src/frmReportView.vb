@@ -71,6 +71,19 @@ Public Class frmReportView
         Me.lblLoading.Left = Me.Width / 2 - Me.lblLoading.Width / 2
     End Sub
 
+    ' Mono raises Shown inside ShowDialog before the dialog's message loop runs (.NET raises it
+    ' from the loop), and the export paths below close and dispose the form from Shown. Posting
+    ' the event once keeps the .NET order.
+    Private bShownPosted As Boolean
+    Protected Overrides Sub OnShown(ByVal e As EventArgs)
+        If bShownPosted Then
+            MyBase.OnShown(e)
+        Else
+            bShownPosted = True
+            BeginInvoke(New Action(Of EventArgs)(AddressOf OnShown), e)
+        End If
+    End Sub
+
     Private Sub frmReportView_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Dim ReportRef As Integer
         Try

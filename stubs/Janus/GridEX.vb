@@ -353,9 +353,10 @@ Namespace Janus.Windows.GridEX
 
         Public ReadOnly Property RootTable As GridEXTable
 
+        ' Bound in one step: Mono's grid, given the data set and then the member, binds to the data
+        ' set itself on the way (one row with no data, whose SelectionChanged the forms would see).
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
-            Me.DataSource = dataSource
-            Me.DataMember = dataMember
+            Me.DataSource = New BindingSource(dataSource, dataMember)
         End Sub
 
         Public Sub Refetch()
