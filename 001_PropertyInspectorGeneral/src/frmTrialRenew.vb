@@ -46,7 +46,9 @@ Public Class frmTrialRenew
         Dim psi As New System.Diagnostics.ProcessStartInfo
         With psi
             .UseShellExecute = True
-            .FileName = Application.StartupPath & "\Software Trial Licensing.exe"
+            ' Joined with the platform's separator: Mono takes the started program's own folder (where
+            ' its libraries are) from this path.
+            .FileName = IO.Path.Combine(Application.StartupPath, "Software Trial Licensing.exe")
             Try
                 ' On failure the wait cursor is reset here, because Exit Sub skips the reset
                 ' below.

@@ -26,8 +26,11 @@ Public MustInherit Class BehindTheLicence
         GetCompanyName()
     End Sub
 
+    ' Also handles what is left in the queue (a quit message left by Application.Exit would close the
+    ' next test's first dialog at once).
     <TearDown>
     Public Sub CloseAll()
+        Application.DoEvents()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next

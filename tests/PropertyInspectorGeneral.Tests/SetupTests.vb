@@ -319,6 +319,7 @@ Public Class SetupTests
         Db("UPDATE Template SET " & String.Join(", ", Enumerable.Range(1, 30).Select(Function(i) "LstBoxItem" & i & " = 'Item " & i & "'")))
         OnForm(Of frmInspReportTemplate)(
             Sub(t)
+                t.lstboxItems.ClearSelected()
                 t.btnEdit.PerformClick()
                 t.btnAdd.PerformClick()
                 t.btnCancel.PerformClick()
