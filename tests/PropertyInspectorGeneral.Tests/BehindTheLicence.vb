@@ -37,6 +37,34 @@ Public MustInherit Class BehindTheLicence
         Global.Property_Inspector_General.My.MyProject.Forms.frmMain = Nothing
     End Sub
 
+    Friend ReadOnly Property Forms As Global.Property_Inspector_General.My.MyProject.MyForms
+        Get
+            Return Global.Property_Inspector_General.My.MyProject.Forms
+        End Get
+    End Property
+
+    Protected Shared Function Db(sql As String) As Object
+        Return DataFolder.Query("PIGData1.accdb", sql)
+    End Function
+
+    ' Mono shows no MDI child of a hidden parent, and frmMain's Load holds the licence check: the
+    ' MDI jobs show the main window with that handler detached (the program keeps its check).
+    Protected Sub ShowMainWithoutItsLoad()
+        Main.GetType().GetEvent("Load").RemoveEventHandler(Main, [Delegate].CreateDelegate(GetType(EventHandler), Main, "frmMain_Load"))
+        Main.Show()
+    End Sub
+
+    ' The next modal form (of type T) is handed to handler from its own message loop: under Mono the
+    ' dialog timer does not fire again while one of its handlers runs, and the dialogs and message
+    ' boxes the handler opens must be answered too.
+    Protected Shared Sub OnForm(Of T As Form)(handler As Action(Of T))
+        Dialogs.OnForm(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() handler(CType(f, T)))))
+    End Sub
+
+    Protected Shared Function Items(list As Control) As String()
+        Return CType(list, ListBox).Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
+    End Function
+
     ' Clicks a ribbon or menu command of the main window, as the user would.
     Protected Sub Click(command As CommandBase)
         Dim handlers = CType(GetType(CommandBase).GetField("ClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(command), [Delegate])

@@ -11,12 +11,6 @@ Imports Property_Inspector_General
 Public Class InspectionTests
     Inherits BehindTheLicence
 
-    Private ReadOnly Property Forms As Global.Property_Inspector_General.My.MyProject.MyForms
-        Get
-            Return Global.Property_Inspector_General.My.MyProject.Forms
-        End Get
-    End Property
-
     <SetUp>
     Public Sub Seed()
         Db("INSERT INTO Clients (ID, FirstName1, LastName1, Phone) VALUES (1, 'Ann', 'Baker', '555-0101'), (2, 'Carl', 'Dunn', '555-0202');" &
@@ -24,14 +18,8 @@ Public Class InspectionTests
             "INSERT INTO Conditions (CondID, CondDescription) VALUES ('G', 'Good'), ('P', 'Poor');" &
             "INSERT INTO Template (Include, TabName, TabKey, Comments, LstBoxItem1, LstBoxItem2) VALUES (1, 'Roof', 'Roof', 'Seen from the ground.', 'Shingles worn', 'Gutters clean'), (0, 'Kitchen', 'Kitchen', 'Kitchen notes.', 'Sink leaks', '');" &
             "INSERT INTO DocSummary (SummaryNotes) VALUES ('{\rtf1\ansi Default summary.\par}');")
-        Dim load = GetType(frmMain).GetMethod("frmMain_Load", BindingFlags.NonPublic Or BindingFlags.Instance)
-        GetType(Form).GetEvent("Load").RemoveEventHandler(Main, [Delegate].CreateDelegate(GetType(EventHandler), Main, load))
-        Main.Show()
+        ShowMainWithoutItsLoad()
     End Sub
-
-    Private Function Db(sql As String) As Object
-        Return DataFolder.Query("PIGData1.accdb", sql)
-    End Function
 
     ' Two saved inspections: Baker at 5 Elm St (Roof and Kitchen, a picture, a summary), Dunn at 7 Oak Ave.
     Private Sub SeedSaved()
@@ -75,10 +63,6 @@ Public Class InspectionTests
     Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
         c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
-
-    Private Shared Function Items(lb As Control) As String()
-        Return CType(lb, ListBox).Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
-    End Function
 
     ' Clicks a note button of the page; Add and Edit get text through the note prompt.
     Private Sub NoteButton(page As Control, button As String, Optional text As String = Nothing)

@@ -28,10 +28,10 @@ Public Class ReportTests
     ' The next program form is handed to work (fill it, click Print), then closed. Posted, so the
     ' dialog timer is free to answer what the print opens.
     Private Sub OnPrintForm(Of T As Form)(work As Action(Of T))
-        Dialogs.OnForm(Sub(f) f.BeginInvoke(Sub()
-                                                work(CType(f, T))
-                                                f.Close()
-                                            End Sub))
+        OnForm(Of T)(Sub(f)
+                         work(f)
+                         f.Close()
+                     End Sub)
     End Sub
 
     ' The text of the one file matching pattern in My Documents made by the job, which is then deleted.

@@ -8,30 +8,6 @@ Imports Property_Inspector_General
 Public Class SetupTests
     Inherits BehindTheLicence
 
-    Private ReadOnly Property Forms As Global.Property_Inspector_General.My.MyProject.MyForms
-        Get
-            Return Global.Property_Inspector_General.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Function Db(sql As String) As Object
-        Return DataFolder.Query("PIGData1.accdb", sql)
-    End Function
-
-    ' Mono shows no MDI child of a hidden parent, and frmMain's Load holds the licence check: the
-    ' MDI jobs show the main window with that handler detached.
-    Private Sub ShowMainWithoutItsLoad()
-        Main.GetType().GetEvent("Load").RemoveEventHandler(Main, [Delegate].CreateDelegate(GetType(EventHandler), Main, "frmMain_Load"))
-        Main.Show()
-    End Sub
-
-    ' The next modal form (of type T) is handed to handler from its own message loop: under Mono the
-    ' dialog timer does not fire again while one of its handlers runs, and the dialogs and message
-    ' boxes the handler opens must be answered too.
-    Private Shared Sub OnForm(Of T As Form)(handler As Action(Of T))
-        Dialogs.OnForm(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() handler(CType(f, T)))))
-    End Sub
-
     ' Answers the next one-field prompt (section name, template item) with text.
     Private Shared Sub Prompt(text As String)
         OnForm(Of Form)(
@@ -51,10 +27,6 @@ Public Class SetupTests
             i += Math.Sign([to] - from)
         Loop
     End Sub
-
-    Private Shared Function Items(list As ListBox) As String()
-        Return list.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
-    End Function
 
     <Test>
     Public Sub MaintainClients_Add_MakesTheNewClientTheCurrentRow()

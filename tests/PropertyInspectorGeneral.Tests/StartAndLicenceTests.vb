@@ -77,8 +77,8 @@ Public Class StartAndLicenceTests
             Threading.Thread.Sleep(500)
             p.Kill()
         End Using
-        For Each db In {"xlic10.accdb", "PIGData1.accdb"}
-            Assert.That(File.ReadAllBytes(Path.Combine(folder, db)), [Is].EqualTo(File.ReadAllBytes(Path.Combine(TestContext.CurrentContext.TestDirectory, db))))
+        For Each database In {"xlic10.accdb", "PIGData1.accdb"}
+            Assert.That(File.ReadAllBytes(Path.Combine(folder, database)), [Is].EqualTo(File.ReadAllBytes(Path.Combine(TestContext.CurrentContext.TestDirectory, database))))
         Next
     End Sub
 

@@ -10,12 +10,6 @@ Public Class UtilityTests
         End Get
     End Property
 
-    ' The next modal form of type T is handed to handler from the form's own message loop (under Mono
-    ' the dialog timer does not fire while a handler of its runs), so its message boxes are answered.
-    Private Shared Sub OnForm(Of T As Form)(handler As Action(Of T))
-        Dialogs.OnForm(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() handler(CType(f, T)))))
-    End Sub
-
     ' Opens Backup/Restore from the ribbon, lets fill work the form, then closes it.
     Private Sub BackupRestore(fill As Action(Of frmBackupRestore))
         OnForm(Of frmBackupRestore)(Sub(b)
