@@ -83,13 +83,6 @@ Namespace Janus.Windows.EditControls
             End Set
         End Property
 
-        Public Shadows ReadOnly Property SelectedValue() As Object
-            Get
-                If SelectedItem Is Nothing Then Return Nothing
-                Return SelectedItem.Value
-            End Get
-        End Property
-
         Public Overrides Property Text() As String
             Get
                 Return MyBase.Text

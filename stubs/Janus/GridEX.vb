@@ -20,11 +20,6 @@ Namespace Janus.Windows.GridEX
         BeginsWith = 10
     End Enum
 
-    Public Enum LogicalOperator
-        [And]
-        [Or]
-    End Enum
-
     Public Enum BoundMode
         Bound
         Unbound
@@ -172,63 +167,6 @@ Namespace Janus.Windows.GridEX
                 Return keys
             End Get
         End Property
-    End Class
-
-    ''' <summary>
-    ''' A column test, and/or conditions joined to it (the first one added without an operator).
-    ''' Text tests ignore case; a value-list column is compared by its shown text.
-    ''' </summary>
-    Public Class GridEXFilterCondition
-        Private ReadOnly column As GridEXColumn
-        Private ReadOnly conditionOperator As ConditionOperator
-        Private ReadOnly value As Object
-        Private ReadOnly parts As New List(Of KeyValuePair(Of LogicalOperator, GridEXFilterCondition))
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal column As GridEXColumn, ByVal conditionOperator As ConditionOperator, ByVal value As Object)
-            Me.column = column
-            Me.conditionOperator = conditionOperator
-            Me.value = value
-        End Sub
-
-        Public Sub AddCondition(ByVal condition As GridEXFilterCondition)
-            AddCondition(LogicalOperator.And, condition)
-        End Sub
-
-        Public Sub AddCondition(ByVal logicalOperator As LogicalOperator, ByVal condition As GridEXFilterCondition)
-            parts.Add(New KeyValuePair(Of LogicalOperator, GridEXFilterCondition)(logicalOperator, condition))
-        End Sub
-
-        Friend Function Matches(ByVal row As GridEXRow) As Boolean
-            Dim result As Boolean
-            Dim first As Boolean = (column Is Nothing)
-            If Not first Then
-                Dim text As String = row.CellText(column)
-                Dim search As String = If(value Is Nothing, "", value.ToString())
-                Select Case conditionOperator
-                    Case ConditionOperator.BeginsWith
-                        result = text.StartsWith(search, StringComparison.CurrentCultureIgnoreCase)
-                    Case ConditionOperator.Contains
-                        result = text.IndexOf(search, StringComparison.CurrentCultureIgnoreCase) >= 0
-                    Case Else
-                        result = String.Equals(text, search, StringComparison.CurrentCultureIgnoreCase)
-                End Select
-            End If
-            For Each part As KeyValuePair(Of LogicalOperator, GridEXFilterCondition) In parts
-                Dim partResult As Boolean = part.Value.Matches(row)
-                If first Then
-                    result = partResult
-                    first = False
-                ElseIf part.Key = LogicalOperator.Or Then
-                    result = result OrElse partResult
-                Else
-                    result = result AndAlso partResult
-                End If
-            Next
-            Return result
-        End Function
     End Class
 
     Public Class GridEXCell
@@ -413,15 +351,23 @@ Namespace Janus.Windows.GridEX
 
         ''' <summary>
         ''' Makes the first row from the top that matches current and returns True; startRow and
-        ''' direction are accepted as the callers give them (-1, 1: from the top, forward).
+        ''' direction are accepted as the callers give them (-1, 1: from the top, forward). Text
+        ''' tests ignore case; a value-list column is compared by its shown text.
         ''' </summary>
         Public Function Find(ByVal column As GridEXColumn, ByVal conditionOperator As ConditionOperator, ByVal value As Object, ByVal startRow As Integer, ByVal direction As Integer) As Boolean
-            Return Find(New GridEXFilterCondition(column, conditionOperator, value), startRow, direction)
-        End Function
-
-        Public Function Find(ByVal condition As GridEXFilterCondition, ByVal startRow As Integer, ByVal direction As Integer) As Boolean
+            Dim search As String = If(value Is Nothing, "", value.ToString())
             For i As Integer = 0 To Rows.Count - 1
-                If condition.Matches(New GridEXRow(Rows(i))) Then
+                Dim text As String = New GridEXRow(Rows(i)).CellText(column)
+                Dim found As Boolean
+                Select Case conditionOperator
+                    Case ConditionOperator.BeginsWith
+                        found = text.StartsWith(search, StringComparison.CurrentCultureIgnoreCase)
+                    Case ConditionOperator.Contains
+                        found = text.IndexOf(search, StringComparison.CurrentCultureIgnoreCase) >= 0
+                    Case Else
+                        found = String.Equals(text, search, StringComparison.CurrentCultureIgnoreCase)
+                End Select
+                If found Then
                     Row = i
                     Return True
                 End If
