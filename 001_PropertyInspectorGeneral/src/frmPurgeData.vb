@@ -48,10 +48,6 @@ Public Class frmPurgeData
             oleDbAdapterDelete.Fill(dtbDelete)
 
             If dtbDelete.Rows.Count > 0 Then
-                If MsgBox(dtbDelete.Rows.Count & " inspection(s) and all their data will be deleted. Are you sure you want to purge?", vbYesNo, "Purge Data") = vbNo Then
-                    Me.Cursor = Cursors.Default
-                    Exit Sub
-                End If
                 Dim lngLoop As Integer
                 For lngLoop = 0 To dtbDelete.Rows.Count - 1
                     Try

@@ -120,7 +120,6 @@ Public Class UtilityTests
     Public Sub PurgeData_DeletesTheInspectionsInTheRange()
         SeedInspection(1, Today.AddHours(9.5))
         SeedInspection(2, Today.AddDays(-400))
-        Dialogs.Answer("Yes")
         Purge(Today.AddDays(-30))
         Assert.That(Dialogs.Said("Inspection data successfully purged."))
         Assert.That(RowsOf(1), [Is].EqualTo(0))
@@ -128,13 +127,10 @@ Public Class UtilityTests
     End Sub
 
     <Test>
-    Public Sub PurgeData_NothingInRangeOrNotConfirmed_DeletesNothing()
+    Public Sub PurgeData_NothingInRange_DeletesNothing()
         SeedInspection(1, Today.AddDays(-400))
-        Dialogs.Answer("OK", "No")
         Purge(Today.AddDays(-30))
-        Purge(Today.AddDays(-500))
-        Assert.That(Dialogs.Messages(0), [Is].EqualTo("Purge Data: No inspections found within the date range selected."))
-        Assert.That(Dialogs.Messages.Count, [Is].EqualTo(2))
+        Assert.That(Dialogs.Messages, [Is].EqualTo({"Purge Data: No inspections found within the date range selected."}))
         Assert.That(RowsOf(1), [Is].EqualTo(4))
     End Sub
 
