@@ -352,6 +352,9 @@ Public Class frmCompanyInfo
                 'This accepts any changes made
                 frmMain.PIGData1DataSet.Company.AcceptChanges()
 
+                'The reports carry the company name read here, so it is read again after the save
+                GetCompanyName()
+
                 'Confirm the save
                 MsgBox("Company Information saved successfully.", MsgBoxStyle.Information, "Save Company Information")
 

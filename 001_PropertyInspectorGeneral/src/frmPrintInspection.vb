@@ -285,6 +285,9 @@ Public Class frmPrintInspection
                     frmReportView.strCalledFrom = "frmPrintCoverPage"
                     Call ShowReport("frmPrintCoverPage")
             End Select
+            ' No inspection is open while this form prints: the address is cleared again, or later exports
+            ' of the session would be named after it.
+            frmMain.g_OpenInspectionAddress = String.Empty
         End If
     End Sub
 

@@ -157,10 +157,22 @@ Public Class ReportTests
             .And.Contain("CmpName: 'O''Hara Homes'").And.Contain("FromDate: Date(2024,03,01)").And.Contain("ToDate: Date(2024,03,31)"))
     End Sub
 
+    ' The company is saved in this session, and an inspection report comes first: the request
+    ' carries the saved name and is not named after the printed address.
     <Test>
     Public Sub RequestPermanentLicenseCode_ExportsCompanyAndComputerName()
-        SeedCompany("Detail", "Adobe PDF", "1, 1, 1, 1, 1, 1")
         Dim before = Directory.GetFiles(myDocs)
+        OnForm(Of frmCompanyInfo)(Sub(c)
+                                      c.CoNameTextBox.Text = "O'Hara Homes"
+                                      c.txtSaveToFolder.Text = saveTo
+                                      c.cboReportType.Text = "Summary"
+                                      c.cboReportOutput.Text = "Microsoft Word"
+                                      c.btnSave.PerformClick()
+                                  End Sub)
+        Click(Main.cmdCompanyInfo)
+        OnPrintForm(Sub(p As frmPrintInspection) p.btnPrint.PerformClick())
+        Click(Main.cmdInspectionReport)
+        Assert.That(File.Exists(Path.Combine(saveTo, "12 Main St.doc")))
         Click(Main.cmdReqPermLicenseCode)
 
         Assert.That(TakeFromMyDocs("RequestPermLicenseCode_*.pdf", before), Does.Contain("RequestPermLicenseCode.rpt") _
