@@ -18,8 +18,9 @@ Public Class frmDocumentControlEdit
         '// populate combos
         GetFonts()
         GetPointSizes()
-        txtEditText.Width = 781
-        txtEditText.Height = 422
+        ' Sized from the form as Resize does: under Mono the font scaling gives the dialog another
+        ' client area, and a fixed size ran over the Save button.
+        frmDocumentControlEdit_Resize(Me, e)
         ' These show the font at the caret, as set by the text loaded in ShowDialog before Load
         ' runs.
         cboFonts.Text = txtEditText.SelectionFont.Name
@@ -33,6 +34,9 @@ Public Class frmDocumentControlEdit
     ''' anything.
     ''' </summary>
     Public Shadows Function ShowDialog(ByRef Document As String) As DialogResult
+        ' The box gets its window before the text is loaded: RTF loaded before that loses its
+        ' formatting under Mono, or throws ("Item has already been added") as the window is made.
+        txtEditText.Handle.ToInt64()
         If Document = "TOC" Then
             GetTableOfContentsText()
             FormMode = "TOC"

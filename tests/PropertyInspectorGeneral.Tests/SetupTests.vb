@@ -323,25 +323,31 @@ Public Class SetupTests
     End Sub
 
     <Test>
-    Public Sub InspectionReportSetup_SummaryNotesAreSavedThenShownAndUpdated()
+    Public Sub InspectionReportSetup_SummaryNotesAreSavedThenShownWithTheirFormattingAndUpdated()
         For Each notes In {"First notes", "Second notes"}
             Dim shown As String = Nothing
             OnForm(Of frmDocumentControl)(
                 Sub(f)
                     OnForm(Of frmDocumentControlEdit)(
                         Sub(edit)
-                            shown = edit.Text & "|" & edit.txtEditText.Text.TrimEnd()
+                            Dim save = edit.btnSave
+                            Dim onSave = edit.GetChildAtPoint(New Point(save.Left + save.Width \ 2, save.Top + save.Height \ 2))
+                            edit.txtEditText.Select(0, 5)
+                            Dim firstBold = edit.txtEditText.TextLength > 0 AndAlso edit.txtEditText.SelectionFont.Bold
+                            shown = String.Join("|", edit.Text, edit.txtEditText.Text.TrimEnd(), firstBold, onSave Is save AndAlso save.Bottom <= edit.ClientSize.Height)
                             edit.txtEditText.Text = notes
-                            edit.btnSave.PerformClick()
+                            edit.txtEditText.Select(0, notes.IndexOf(" "))
+                            edit.btnBold.PerformClick()
+                            save.PerformClick()
                         End Sub)
                     f.btnEditSummary.PerformClick()
                     f.btnClose.PerformClick()
                 End Sub)
             Click(Main.cmdDocuments)
-            Assert.That(shown, [Is].EqualTo("Edit - Summary Notes|" & If(notes = "First notes", "", "First notes")))
+            Assert.That(shown, [Is].EqualTo(If(notes = "First notes", "Edit - Summary Notes||False|True", "Edit - Summary Notes|First notes|True|True")))
         Next
         Assert.That(Db("SELECT COUNT(*) FROM DocSummary"), [Is].EqualTo(1))
-        Assert.That(CStr(Db("SELECT SummaryNotes FROM DocSummary")), Does.StartWith("{\rtf").And.Contains("Second notes"))
+        Assert.That(CStr(Db("SELECT SummaryNotes FROM DocSummary")), Does.StartWith("{\rtf").And.Contains("\b S").And.Contains(" notes"))
     End Sub
 
     <Test>
