@@ -7,9 +7,12 @@ Partial Public Class frmMain
         ' Panel changes do nothing while no inspection is open, so the inspection forms are never
         ' shown empty.
         If g_InspectionOpened Then
+            ' Each form is hidden before its Show: Mono un-maximizes an MDI child when another child
+            ' is maximized and then ignores the next Maximized, unless the form is shown anew.
             Select Case e.SelectedPanel.Name()
                 Case "uipGeneral"
                     frmInspectionGeneral.MdiParent = Me
+                    frmInspectionGeneral.Hide()
                     frmInspectionGeneral.Show()
                     frmInspectionGeneral.WindowState = FormWindowState.Maximized
                     frmInspectionGeneral.BringToFront()
@@ -19,6 +22,7 @@ Partial Public Class frmMain
                     frmInspectionSummary.WindowState = FormWindowState.Maximized
                     frmInspectionSummary.SendToBack()
                     frmInspectionDetails.MdiParent = Me
+                    frmInspectionDetails.Hide()
                     frmInspectionDetails.Show()
                     frmInspectionDetails.WindowState = FormWindowState.Maximized
                     frmInspectionDetails.BringToFront()
@@ -31,6 +35,7 @@ Partial Public Class frmMain
 
                 Case "uipSummary"
                     frmInspectionSummary.MdiParent = Me
+                    frmInspectionSummary.Hide()
                     frmInspectionSummary.Show()
                     frmInspectionSummary.WindowState = FormWindowState.Maximized
                     frmInspectionSummary.BringToFront()

@@ -455,10 +455,10 @@ Namespace Janus.Windows.GridEX.EditControls
 
     ''' <summary>
     ''' A combo box listing a table (SetDataBinding) by DisplayMember. Value is the ValueMember of
-    ''' the selected row, or of the row whose text is typed; setting it selects that row.
-    ''' SetDataBinding keeps the text already there. ValueChanged is raised when the user picks a
-    ''' row or code sets Value. DesignTimeLayout (GridEXLayout format) is kept; the list shows
-    ''' DisplayMember only.
+    ''' the selected row, or of the row whose text is typed; setting it selects that row and shows
+    ''' its text, also when it was already selected. SetDataBinding keeps the text already there.
+    ''' ValueChanged is raised when the user picks a row or code sets Value. DesignTimeLayout
+    ''' (GridEXLayout format) is kept; the list shows DisplayMember only.
     ''' </summary>
     Public Class MultiColumnCombo
         Inherits ComboBox
@@ -487,6 +487,7 @@ Namespace Janus.Windows.GridEX.EditControls
                 For i As Integer = 0 To MyBase.Items.Count - 1
                     If CType(MyBase.Items(i), DataRowView)(ValueMember).ToString() = CStr(value) Then
                         SelectedIndex = i
+                        Text = GetItemText(MyBase.Items(i))
                         RaiseEvent ValueChanged(Me, EventArgs.Empty)
                         Exit Property
                     End If

@@ -376,6 +376,8 @@ Namespace Janus.Windows.UI.Tab
     ''' TabPages holds every page in order (Index, SelectedIndex and TabPages(i) count them all);
     ''' only pages with TabVisible = True are on the tab control. SelectedTabChanged is raised when
     ''' the selected page really changes, by code or by the user; the first page added is selected.
+    ''' A SelectedIndex past the last page leaves no page selected, without the event, so the page
+    ''' selected next raises it even when it was the selected one.
     ''' The selection is kept here, so it works before the control has a window handle.
     ''' </summary>
     Public Class UITab
@@ -433,7 +435,7 @@ Namespace Janus.Windows.UI.Tab
                 Return TabPages.IndexOf(_selectedTab)
             End Get
             Set(ByVal value As Integer)
-                SelectedTab = TabPages(value)
+                If value < TabPages.Count Then SelectedTab = TabPages(value) Else _selectedTab = Nothing
             End Set
         End Property
 

@@ -128,6 +128,12 @@ Public Class InspectionTests
         Assert.That(Main.StatusBar.Panels("Client").Text & Main.StatusBar.Panels("Address").Text, Does.Contain("Client: Carl Dunn").And.Contain("Address: 7 Oak Ave"))
         Assert.That({g.txtAddr1.Text, g.txtCity.Text, g.txtAgentName.Text, g.cboClients.Text, g.datpkrInspDate.Value.ToString("yyyy-MM-dd"), g.datpkrInspTime.Value.ToString("HH:mm")},
                     [Is].EqualTo({"7 Oak Ave", "Shelbyville", "Sam", "Dunn", "2024-04-01", "14:00"}))
+
+        ' The client in the first row of the list (the lowest ID) shows by name too.
+        Dialogs.Answer("No")
+        Click(Main.cmdCloseInspection)
+        OpenInspection("Address1", "5 Elm")
+        Assert.That(Forms.frmInspectionGeneral.cboClients.Text, [Is].EqualTo("Baker"))
     End Sub
 
     <Test>
@@ -147,12 +153,15 @@ Public Class InspectionTests
         Assert.That(Forms.frmInspectionDetails.Visible And Forms.frmInspectionSummary.Visible)
         Assert.That(Forms.frmInspectionDetails.UiTab1.SelectedTab.Text, [Is].EqualTo("Roof"))
         Assert.That(Main.btnSave.Enabled)
-        Dim front = Function() Main.Controls.OfType(Of MdiClient).First().Controls(0)
-        Assert.That(front(), [Is].SameAs(Forms.frmInspectionDetails))
-        Main.uipNavigator.SelectedPanel = Main.uipSummary
-        Assert.That(front(), [Is].SameAs(Forms.frmInspectionSummary))
-        Main.uipNavigator.SelectedPanel = Main.uipGeneral
-        Assert.That(front(), [Is].SameAs(g))
+        ' After every change the chosen form is in front and fills the workspace.
+        Dim workspace = Main.Controls.OfType(Of MdiClient).First()
+        For Each panel In {Main.uipDetails, Main.uipSummary, Main.uipDetails, Main.uipGeneral, Main.uipSummary, Main.uipGeneral, Main.uipDetails}
+            Main.uipNavigator.SelectedPanel = panel
+            Application.DoEvents()
+            Dim front = CType(workspace.Controls(0), Form)
+            Assert.That(front, [Is].SameAs(If(panel Is Main.uipDetails, Forms.frmInspectionDetails, If(panel Is Main.uipSummary, CType(Forms.frmInspectionSummary, Form), g))), panel.Name)
+            Assert.That(front.WindowState = FormWindowState.Maximized AndAlso front.Bounds.Contains(workspace.ClientRectangle), panel.Name)
+        Next
     End Sub
 
     <Test>
@@ -191,6 +200,29 @@ Public Class InspectionTests
         CType(kitchen.Controls("chkKitchen"), CheckBox).Checked = True
         Assert.That(kitchen.Controls("txtTempComments").Text, [Is].EqualTo("Kitchen notes."))
         Assert.That(Items(kitchen.Controls("lstboxPreDefined")), [Is].EqualTo({"Sink leaks"}))
+    End Sub
+
+    ' With exactly one section its page loads as the first page does with several: the template
+    ' for a new inspection, the saved notes for an opened one, which a save keeps.
+    <Test>
+    Public Sub Details_ExactlyOneSection_LoadsItsPageForNewAndOpenedInspections()
+        Db("DELETE FROM PropertySections WHERE SectionName = 'Kitchen'")
+        NewInspection("5 Elm St")
+        Dim roof = Section("Roof")
+        Assert.That(CType(roof.Controls("chkRoof"), CheckBox).Checked)
+        Assert.That(roof.Controls("txtTempComments").Text, [Is].EqualTo("Seen from the ground."))
+        Dialogs.Answer("No")
+        Click(Main.cmdCloseInspection)
+
+        SeedSaved()
+        OpenInspection("Address1", "5 Elm")
+        roof = Section("Roof")
+        Assert.That(CType(roof.Controls("chkRoof"), CheckBox).Checked)
+        Assert.That(Items(roof.Controls("lstboxNotes")), [Is].EqualTo({"Moss"}))
+        Main.uipNavigator.SelectedPanel = Main.uipGeneral
+        Main.btnSave.PerformClick()
+        Assert.That(Dialogs.Said("Inspection saved successfully."))
+        Assert.That(Db("SELECT LstBoxItem1 FROM InspDetail WHERE ClientID = 1 AND TabName = 'Roof'"), [Is].EqualTo("Moss"))
     End Sub
 
     <Test>
