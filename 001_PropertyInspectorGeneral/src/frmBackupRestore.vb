@@ -38,7 +38,8 @@ Public Class frmBackupRestore
                     ' Answering No leaves the existing file in place and stops the backup.
                     yn = MsgBox("Backup file " & sNewBackupFile & " already exists.  Overwrite it?", vbYesNo, "File Already Exists")
                     If yn = vbYes Then
-                        File.Delete(sNewBackupFile)
+                        ' The old backup is deleted only when the database is there to replace it.
+                        If File.Exists(GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb") Then File.Delete(sNewBackupFile)
                     Else
                         Exit Sub
                     End If
@@ -55,8 +56,8 @@ Public Class frmBackupRestore
                             zip.AddFile(sOldFile, "")
                         Else
                             MsgBox("Property Inspector General database file not found.", , "Error")
-                            ' Returns before Save, so no new archive is written. If the user chose
-                            ' to overwrite, the old file is already deleted by this point.
+                            ' Returns before Save, so no new archive is written, and an existing
+                            ' one was not deleted.
                             Exit Sub
                         End If
                         zip.Save()
@@ -105,12 +106,21 @@ Public Class frmBackupRestore
                 End If
 
                 'unzip files to restore folder
-                Using zip As ZipFile = ZipFile.Read(sNewBackupFile)
-                    Dim entry As ZipEntry
-                    For Each entry In zip
-                        entry.Extract(sFolder, CType(-1, ExtractExistingFileAction))
-                    Next
-                End Using
+                Try
+                    Using zip As ZipFile = ZipFile.Read(sNewBackupFile)
+                        Dim entry As ZipEntry
+                        For Each entry In zip
+                            entry.Extract(sFolder, CType(-1, ExtractExistingFileAction))
+                        Next
+                    End Using
+                Catch ex As Exception
+                    MsgBox("Restore ended with error: " & ex.Message, , "Restore Error")
+                    Exit Sub
+                End Try
+                If File.Exists(sDatabaseFolder) = False Then
+                    MsgBox("Property Inspector General database file not found in " & sNewBackupFile & ".", , "Restore Error")
+                    Exit Sub
+                End If
 
                 'copy files
                 sDatabaseOld = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"

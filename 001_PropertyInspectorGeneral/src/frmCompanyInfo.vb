@@ -361,6 +361,10 @@ Public Class frmCompanyInfo
             Catch ex As Exception
                 MsgBox(ex.StackTrace)
                 MsgBox("Company Information Update - Failed")
+                ' Nothing was saved: the table drops the edits and the form stays open with them.
+                frmMain.PIGData1DataSet.Company.RejectChanges()
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
 
             'Set the modal of the form as save ok
@@ -441,12 +445,21 @@ Public Class frmCompanyInfo
         OpenFileDialog1.FileName = String.Empty
 
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim sLogoPath As String = txtLogoPath.Text
             ' MaxLength only limits typing, so a path set from the dialog can be longer than the
             ' 50 characters the box otherwise allows.
             txtLogoPath.Text = OpenFileDialog1.FileName
-            ' A file that is not a valid image makes Image.FromFile throw here.
-            myImage = Image.FromFile(txtLogoPath.Text)
-            picCompanyLogo.Image = myImage
+            ' A file that is not a valid image makes Image.FromFile throw here; the logo shown
+            ' and its path are then kept.
+            Try
+                myImage = Image.FromFile(txtLogoPath.Text)
+                ' The image shown before keeps its file open until it is disposed.
+                If picCompanyLogo.Image IsNot Nothing Then picCompanyLogo.Image.Dispose()
+                picCompanyLogo.Image = myImage
+            Catch ex As Exception
+                MsgBox("The selected file is not a picture: " & ex.Message, MsgBoxStyle.Exclamation, "Company Logo")
+                txtLogoPath.Text = sLogoPath
+            End Try
         End If
 
         txtLogoPath.Focus()

@@ -26,13 +26,14 @@ Public Class frmConditionsDetail
     End Function
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.Cursor = Cursors.WaitCursor
-        ' AddRecord and EditRecord close the form themselves.
+        ' AddRecord and EditRecord close the form themselves, and a failed save leaves it open.
         If ValidateForm() Then
             If Me.FormMode = "Add" Then
                 AddRecord()
             Else
                 EditRecord()
             End If
+            If Me.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
         Else
             Me.Cursor = Cursors.Default
             Exit Sub
@@ -100,6 +101,9 @@ Public Class frmConditionsDetail
             frmMain.PIGData1DataSet.Conditions.AcceptChanges()
         Catch ex As Exception
             MsgBox("Add condition failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Condition")
+            frmMain.PIGData1DataSet.Conditions.RejectChanges()
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -118,6 +122,9 @@ Public Class frmConditionsDetail
             frmMain.PIGData1DataSet.Conditions.AcceptChanges()
         Catch ex As Exception
             MsgBox("Edit condition record failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit Condition")
+            frmMain.PIGData1DataSet.Conditions.RejectChanges()
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()

@@ -411,7 +411,7 @@ Public Class frmInspectionDetails
                         ' "LstBoxItem" & k + 1 evaluates k + 1 first, so k = 0 reads column
                         ' LstBoxItem1 and k = 29 reads LstBoxItem30. Empty slots are skipped, so
                         ' the notes keep column order with the gaps closed.
-                        If InspDetailDataTable.Rows(0).Item("LstBoxItem" & k + 1) <> String.Empty Then
+                        If InspDetailDataTable.Rows(0).Item("LstBoxItem" & k + 1).ToString <> String.Empty Then
                             lbNotes.Items.Add(InspDetailDataTable.Rows(0).Item("LstBoxItem" & k + 1))
                         End If
                     Next
@@ -621,7 +621,8 @@ Public Class frmInspectionDetails
         Dim lstboxNotesNumbers As ListBox = UiTab1.SelectedTab.Controls("lstboxNotesNumbers")
 
         ' The added text is the pre-defined list's current selection; the dragged data in e.Data
-        ' is not read.
+        ' is not read, and a drop with nothing selected adds nothing.
+        If lstboxPreDefined.SelectedItem Is Nothing Then Exit Sub
         lstboxNotes.Items.Add(lstboxPreDefined.SelectedItem)
 
         ' Update Notes Number listbox with Notes count
@@ -691,7 +692,8 @@ Public Class frmInspectionDetails
         Dim lstboxPreDefined As ListBox = UiTab1.SelectedTab.Controls("lstboxPreDefined")
 
         ' An empty box takes the phrase alone, with no leading blank line. Otherwise the phrase
-        ' goes on a new line.
+        ' goes on a new line. A drop with nothing selected adds nothing.
+        If lstboxPreDefined.SelectedItem Is Nothing Then Exit Sub
         If txtTempComment.Text = String.Empty Then
             txtTempComment.Text = lstboxPreDefined.SelectedItem.ToString
         Else
@@ -766,8 +768,8 @@ Public Class frmInspectionDetails
         End If
 
         Dim picPicsLoaded As PictureBox = UiTab1.SelectedTab.Controls("picPicsLoaded")
-        ' The indicator counts rows for any section in the table, not only this one.
-        If tblPicturesDataTable.Rows.Count > 0 Then
+        ' The indicator counts only this section's rows in the table.
+        If tblPicturesDataTable.Select("Section = '" & txtSectionName.Replace("'", "''") & "'").Length > 0 Then
             picPicsLoaded.Visible = True
             picPicsLoaded.Location = New Point(477, 50)
             picPicsLoaded.BringToFront()
@@ -968,12 +970,13 @@ Public Class frmInspectionDetails
 
         'Intercept the Window Message
         Protected Overrides Sub WndProc(ByRef m As Message)
+            ' The list scrolls in the base handler, so its TopIndex is copied after it.
+            MyBase.WndProc(m)
+
             'Scroll
             If m.Msg = WM_VSCROLL AndAlso targetLB IsNot Nothing Then
                 targetLB.TopIndex = sourceLB.TopIndex
             End If
-
-            MyBase.WndProc(m)
         End Sub
 
     End Class

@@ -1110,10 +1110,11 @@ Public Class frmInspectionPictures
     ''' </summary>
     Private Sub ShowImagePreview1(ByVal img As String)
 
-        ' FileAccess.Read is enough to open read-only files.
-        Dim fs As New IO.FileStream(img, IO.FileMode.Open, IO.FileAccess.Read)
-        picPreview1.Image = Image.FromStream(fs)
-        fs.Close()
+        ' FileAccess.Read is enough to open read-only files. The image is copied into a bitmap of
+        ' its own, because an image read from a stream needs that stream while it is shown.
+        Using fs As New IO.FileStream(img, IO.FileMode.Open, IO.FileAccess.Read)
+            picPreview1.Image = New Bitmap(Image.FromStream(fs))
+        End Using
 
     End Sub
 
@@ -1122,9 +1123,9 @@ Public Class frmInspectionPictures
     ''' </summary>
     Private Sub ShowImagePreview2(ByVal img As String)
 
-        Dim fs As New IO.FileStream(img, IO.FileMode.Open, IO.FileAccess.Read)
-        picPreview2.Image = Image.FromStream(fs)
-        fs.Close()
+        Using fs As New IO.FileStream(img, IO.FileMode.Open, IO.FileAccess.Read)
+            picPreview2.Image = New Bitmap(Image.FromStream(fs))
+        End Using
 
     End Sub
 

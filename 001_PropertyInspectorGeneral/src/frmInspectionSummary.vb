@@ -86,7 +86,7 @@ Public Class frmInspectionSummary
         End If
 
         ' The font and size boxes are set to match the loaded text.
-        cboFonts.Text = txtEditText.Font.Name
+        cboFonts.Text = txtEditText.SelectionFont.Name
         cboPointSizes.Text = txtEditText.SelectionFont.Size
         Me.txtEditText.Focus()
         Me.txtEditText.Select()

@@ -300,6 +300,7 @@ Partial Public Class frmMain
                         End Using
                     Catch ex As Exception
                         Me.Cursor = Cursors.Default
+                        bSaveError = True
                         MsgBox("Delete of detail record ended in error.", MsgBoxStyle.Critical, "Remove Detail Record")
                     End Try
                 End If
@@ -338,6 +339,7 @@ Partial Public Class frmMain
                 End Using
             Catch ex As Exception
                 Me.Cursor = Cursors.Default
+                bSaveError = True
                 MsgBox("Delete of picture records ended in error.", MsgBoxStyle.Critical, "Remove Picture Records")
             End Try
 

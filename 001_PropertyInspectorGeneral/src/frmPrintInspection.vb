@@ -38,30 +38,30 @@ Public Class frmPrintInspection
                     ' handlers.
                     Case "Print - Inspection Report"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".pdf"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".pdf"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".pdf"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".pdf"
                         End If
                     Case "Print - Inspection Cover Page"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.pdf"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.pdf"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.pdf"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.pdf"
                         End If
                 End Select
             Else
                 Select Case Me.Text
                     Case "Print - Inspection Report"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".doc"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".doc"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".doc"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".doc"
                         End If
                     Case "Print - Inspection Cover Page"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.doc"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.doc"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.doc"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.doc"
                         End If
                 End Select
             End If
@@ -370,15 +370,15 @@ Public Class frmPrintInspection
                 Select Case Me.Text
                     Case "Print - Inspection Report"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".pdf"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".pdf"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".pdf"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".pdf"
                         End If
                     Case "Print - Inspection Cover Page"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.pdf"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.pdf"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.pdf"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.pdf"
                         End If
                 End Select
 
@@ -395,15 +395,15 @@ Public Class frmPrintInspection
                 Select Case Me.Text
                     Case "Print - Inspection Report"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".doc"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".doc"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".doc"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".doc"
                         End If
                     Case "Print - Inspection Cover Page"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.doc"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.doc"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.doc"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.doc"
                         End If
                 End Select
             Else
@@ -423,30 +423,30 @@ Public Class frmPrintInspection
                 Select Case Me.Text
                     Case "Print - Inspection Report"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".pdf"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".pdf"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".pdf"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".pdf"
                         End If
                     Case "Print - Inspection Cover Page"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.pdf"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.pdf"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.pdf"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.pdf"
                         End If
                 End Select
             Else
                 Select Case Me.Text
                     Case "Print - Inspection Report"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".doc"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".doc"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & ".doc"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & ".doc"
                         End If
                     Case "Print - Inspection Cover Page"
                         If frmMain.g_InspectionReportPath <> String.Empty Then
-                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.doc"
+                            txtFileName.Text = frmMain.g_InspectionReportPath & "\" & ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.doc"
                         Else
-                            txtFileName.Text = grdEX1.CurrentRow.Cells("Address1").Value.ToString & "_Cover.doc"
+                            txtFileName.Text = ValidFileName(grdEX1.CurrentRow.Cells("Address1").Value.ToString) & "_Cover.doc"
                         End If
                 End Select
             End If

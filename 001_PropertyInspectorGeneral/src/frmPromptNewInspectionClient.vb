@@ -49,6 +49,7 @@ Public Class frmPromptNewInspectionClient
     ''' </summary>
     Private Function ValidateForm()
         ValidateForm = True
+        ErrorProvider1.Clear()
         If cboClients.Text = "Select Client (Last Name)" Then
             ValidateForm = False
             ErrorProvider1.SetError(cboClients, "Client selection is required.")

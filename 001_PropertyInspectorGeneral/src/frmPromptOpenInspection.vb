@@ -186,8 +186,8 @@ Public Class frmPromptOpenInspection
 
         Dim Valid As Boolean = True
 
-        ' A RowIndex of -1 means no data row is current.
-        If Me.grdEX1.CurrentRow.RowIndex = -1 Then
+        ' No current row, or a RowIndex of -1, means no data row is current.
+        If Me.grdEX1.CurrentRow Is Nothing OrElse Me.grdEX1.CurrentRow.RowIndex = -1 Then
             MsgBox("No record selected.", MsgBoxStyle.OkOnly, "Address Lookup")
             Valid = False
         Else

@@ -95,12 +95,10 @@ Public Class frmReportView
             ReportRef = Int((100000 * Rnd()) + 1)
             'Extract the datasource connection string from the app.config file
             rptConnectionString = Replace(Split((My.Settings.PIGData1ConnectionString), ";")(1), "Data Source=", "")
-            ' A bare file name or a |DataDirectory| path is rebuilt under the startup folder. Mid
-            ' from Len-13 keeps the last 14 characters, so a 30-character value keeps characters
-            ' 17 to 30. This only gives the right file when the database file name is exactly 14
-            ' characters.
+            ' A bare file name or a |DataDirectory| path is rebuilt under the startup folder, with
+            ' the file name that follows the last "\".
             If Not rptConnectionString.Contains("\") Or rptConnectionString.Contains("|DataDirectory|") Then
-                rptConnectionString = Application.StartupPath & "\" & Mid(rptConnectionString, Len(rptConnectionString) - 13)
+                rptConnectionString = Application.StartupPath & "\" & Mid(rptConnectionString, InStrRev(rptConnectionString, "\") + 1)
             End If
             Debug.Print(frmMain.g_ReportPath & MyFNameExt)
             Debug.Print(rptConnectionString)
@@ -131,10 +129,11 @@ Public Class frmReportView
                     BringToFront()
                 Case frmMain.mReportOutputOption.ADOBE
                     If frmMain.g_OpenInspectionAddress <> String.Empty Then
-                        ' Apostrophes are removed from the address used as the file name. Every
-                        ' export of the same address reuses this name, and the random number is
-                        ' used only when there is no address.
-                        MyFNameExt = Replace(frmMain.g_OpenInspectionAddress, "'", "") & ".pdf"
+                        ' Apostrophes are removed from the address used as the file name, and
+                        ' characters a file name cannot hold are turned into "-". Every export of
+                        ' the same address reuses this name, and the random number is used only
+                        ' when there is no address.
+                        MyFNameExt = ValidFileName(Replace(frmMain.g_OpenInspectionAddress, "'", "")) & ".pdf"
                     Else
                         ' For example, "Survey.rpt" becomes "Survey_4821.pdf".
                         MyFNameExt = Replace(MyFNameExt, ".rpt", "_" & ReportRef & ".pdf")
@@ -176,7 +175,7 @@ Public Class frmReportView
 
                 Case frmMain.mReportOutputOption.WORD
                     If frmMain.g_OpenInspectionAddress <> String.Empty Then
-                        MyFNameExt = Replace(frmMain.g_OpenInspectionAddress, "'", "") & ".doc"
+                        MyFNameExt = ValidFileName(Replace(frmMain.g_OpenInspectionAddress, "'", "")) & ".doc"
                     Else
                         MyFNameExt = Replace(MyFNameExt, ".rpt", "_" & ReportRef & ".doc")
                     End If

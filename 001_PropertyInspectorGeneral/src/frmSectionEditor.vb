@@ -105,6 +105,7 @@ Public Class frmSectionEditor
         Dim cnt As Integer
 
         Me.Cursor = Cursors.WaitCursor
+        bSaveError = False
 
         'Clear lookup table first to remove and old values
         Try
@@ -144,7 +145,8 @@ Public Class frmSectionEditor
 
         Next
 
-        ' The dialog closes only when no insert has set bSaveError.
+        ' The dialog closes only when no insert of this save has set bSaveError.
+        Me.Cursor = Cursors.Default
         If bSaveError = False Then
             MsgBox("Property Sections List saved successfully.", MsgBoxStyle.Information, "Save Sections")
             Me.Close()

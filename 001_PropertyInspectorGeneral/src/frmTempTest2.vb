@@ -36,7 +36,7 @@ Public Class frmTempTest2
 
         Select Case stringval
             Case "Add"
-                If frmPromptEditListBoxItem.ShowDialog("Add", ctrl.SelectedItem.ToString) = Windows.Forms.DialogResult.OK Then
+                If frmPromptEditListBoxItem.ShowDialog("Add", ctrl.SelectedItem & "") = Windows.Forms.DialogResult.OK Then
                     ctrl.Items.Insert(ctrl.Items.Count, frmPromptEditListBoxItem.txtListBoxItem.Text)
                     ' The new number is the count before insertion plus one; with 10 rows this
                     ' adds "11". Inserting at Count appends.
@@ -106,7 +106,11 @@ Public Class frmTempTest2
 
 
     Private Sub lstboxNotes_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lstboxNotes.DragDrop
+        ' The pre-defined list's selection is added, with its number, as Add does; nothing when
+        ' nothing is selected.
+        If lstboxPreDefined.SelectedItem Is Nothing Then Exit Sub
         lstboxNotes.Items.Add(lstboxPreDefined.SelectedItem.ToString)
+        lstboxNotesNumbers.Items.Add(CStr(lstboxNotesNumbers.Items.Count + 1))
     End Sub
 
     Private Sub lstboxNotes_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lstboxNotes.DragEnter
@@ -124,7 +128,8 @@ Public Class frmTempTest2
     End Sub
 
     Private Sub txtTempComments_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles txtTempComments.DragDrop
-        ' With empty comments the result starts with a line break.
+        ' With empty comments the result starts with a line break. Nothing selected adds nothing.
+        If lstboxPreDefined.SelectedItem Is Nothing Then Exit Sub
         txtTempComments.Text = txtTempComments.Text + vbNewLine + lstboxPreDefined.SelectedItem.ToString
     End Sub
 
@@ -163,12 +168,12 @@ Public Class frmTempTest2
         End Sub
 
         Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+            MyBase.WndProc(m)
             If m.Msg = WM_VSCROLL AndAlso targetLB IsNot Nothing Then
-                ' Only scroll bar messages are relayed. The other list's first visible row is set
-                ' to match this one's, and then the message goes on to the normal handler.
+                ' Only scroll bar messages are relayed. Once the normal handler has scrolled this
+                ' list, the other list's first visible row is set to match this one's.
                 targetLB.TopIndex = sourceLB.TopIndex
             End If
-            MyBase.WndProc(m)
         End Sub
 
     End Class

@@ -2,9 +2,7 @@ Module modGlobal
     'PURPOSE: Clears all controls on passed in form or frame
     Public Sub ClearFormControls(ByVal frm As Control)
         For Each ctl As Control In frm.Controls
-            For Each c As Control In ctl.Controls
-                ClearFormControls(c)
-            Next
+            ClearFormControls(ctl)
             If TypeOf ctl Is TextBox Then CType(ctl, TextBox).Text = ""
             If TypeOf ctl Is ComboBox Then CType(ctl, ComboBox).SelectedIndex = -1
             If TypeOf ctl Is DateTimePicker Then CType(ctl, DateTimePicker).Text = ""
@@ -17,9 +15,7 @@ Module modGlobal
     End Sub
     Public Sub gfn_EnterTab(ByVal frm As Control) 'Turns any enter key press to a tab
         For Each ctl As Control In frm.Controls
-            For Each c As Control In ctl.Controls
-                gfn_EnterTab(c)
-            Next
+            gfn_EnterTab(ctl)
             AddHandler ctl.KeyDown, AddressOf GeneralKeyHandler
         Next
     End Sub
@@ -36,6 +32,10 @@ Module modGlobal
     '         or only contains spaces.  Returns 'False' otherwise
     Public Function IsBlank(ByVal inString As String)
         Return System.String.IsNullOrEmpty(Trim(inString))
+    End Function
+    'PURPOSE: Returns the text with each character that a file name cannot hold turned into "-"
+    Public Function ValidFileName(ByVal inString As String) As String
+        Return String.Join("-", inString.Split(System.IO.Path.GetInvalidFileNameChars()))
     End Function
     Public Function GetDBValue(ByVal dataRow As DataRow, ByVal itemName As String) As String
 

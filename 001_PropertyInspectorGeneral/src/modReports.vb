@@ -16,7 +16,7 @@ Module modReports
                 adp.Fill(dt)
                 'Sections
                 If dt.Rows.Count > 0 Then
-                    FormulaFields("PicPath1").Text = "'" & dt.Rows(0).Item("PicPath1").ToString & "'"
+                    FormulaFields("PicPath1").Text = "'" & Replace(dt.Rows(0).Item("PicPath1").ToString, "'", "''") & "'"
                 Else
                     FormulaFields("PicPath1").Text = String.Empty
                 End If
@@ -42,7 +42,7 @@ Module modReports
                 adp.Fill(dt)
                 'Sections
                 If dt.Rows.Count > 0 Then
-                    FormulaFields("PicPath1").Text = "'" & dt.Rows(0).Item("PicPath1").ToString & "'"
+                    FormulaFields("PicPath1").Text = "'" & Replace(dt.Rows(0).Item("PicPath1").ToString, "'", "''") & "'"
                 Else
                     FormulaFields("PicPath1").Text = String.Empty
                 End If

@@ -202,6 +202,29 @@ Public Class InspectionTests
         Assert.That(Items(kitchen.Controls("lstboxPreDefined")), [Is].EqualTo({"Sink leaks"}))
     End Sub
 
+    ' frmTempTest2, the notes page's prototype that no command opens: Add with no note selected, drops
+    ' with nothing selected, and a dropped note deleted again.
+    <Test>
+    Public Sub NotesPrototype_AddAndDropWithNothingSelected_DroppedNoteKeepsTheNumbersLevel()
+        Using t As New frmTempTest2
+            t.Show()
+            Dialogs.OnForm(Sub(f)
+                               CType(f, frmPromptEditListBoxItem).txtListBoxItem.Text = "Item11"
+                               CType(f, frmPromptEditListBoxItem).btnOK.PerformClick()
+                           End Sub)
+            t.btnAdd.PerformClick()
+            Dim drop = New DragEventArgs(New DataObject("x"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            Raise(t.lstboxNotes, "OnDragDrop", drop)
+            Raise(t.txtTempComments, "OnDragDrop", drop)
+            t.lstboxPreDefined.SelectedIndex = 0
+            Raise(t.lstboxNotes, "OnDragDrop", drop)
+            Assert.That(Items(t.lstboxNotesNumbers).Last(), [Is].EqualTo("12"))
+            t.lstboxNotes.SelectedIndex = 11
+            t.btnDelete.PerformClick()
+            Assert.That(Items(t.lstboxNotes).Last() & "|" & Items(t.lstboxNotesNumbers).Length & "|" & t.txtTempComments.Text, [Is].EqualTo("Item11|11|"))
+        End Using
+    End Sub
+
     ' With exactly one section its page loads as the first page does with several: the template
     ' for a new inspection, the saved notes for an opened one, which a save keeps.
     <Test>
@@ -304,13 +327,18 @@ Public Class InspectionTests
     <Test>
     Public Sub Save_ExistingInspection_DeletesUncheckedSections_KeepsTheClientsOtherSummaries()
         SeedSaved()
-        Dialogs.Answer("OK", "No")
+        Dialogs.Answer("OK", "OK", "OK", "No")
         OpenInspection("Address1", "5 Elm")
         Dim roof = Section("Roof")
         Assert.That(Items(roof.Controls("lstboxNotes")), [Is].EqualTo({"Moss"}))
         CType(Section("Kitchen").Controls("chkKitchen"), CheckBox).Checked = False
         Main.uipNavigator.SelectedPanel = Main.uipSummary
         Forms.frmInspectionSummary.txtEditText.Text = "New Elm summary."
+        ' a delete that fails is no successful save
+        Db("CREATE TRIGGER KeepDetail BEFORE DELETE ON InspDetail BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        Main.btnSave2.PerformClick()
+        Assert.That(Dialogs.Messages, [Is].EqualTo({"Remove Detail Record: Delete of detail record ended in error.", "Save Inspection: Inspection not saved successfully."}))
+        Db("DROP TRIGGER KeepDetail")
         Main.btnSave2.PerformClick()
 
         Assert.That(Db("SELECT group_concat(Address1 || '/' || TabName) FROM InspDetail WHERE ClientID = 1"), [Is].EqualTo("5 Elm St/Roof"))
@@ -391,14 +419,15 @@ Public Class InspectionTests
         Assert.That(Dialogs.Said("No client records have been set up."))
         Dialogs.OnForm(Sub(f) f.BeginInvoke(Sub()
                                                 CType(f, frmPromptOpenInspection).btnOpen.PerformClick()
+                                                Raise(CType(f, frmPromptOpenInspection).grdEX1, "OnDoubleClick", EventArgs.Empty)
                                                 f.Close()
                                             End Sub))
         Click(Main.cmdOpenInspection)
-        Assert.That(Dialogs.Said("No inspections exist."))
+        Assert.That(Dialogs.Messages.Skip(1), [Is].EqualTo({"Print: No inspections exist.", "Address Lookup: No record selected."}))
         Assert.That(Main.g_InspectionOpened, [Is].False)
         Db("INSERT INTO Clients (ID, FirstName1, LastName1) VALUES (1, 'Ann', 'Baker')")
 
-        Dim noAddress As String = Nothing
+        Dim noAddress As String = Nothing, noClient As String = Nothing
         Dialogs.OnForm(Sub(f)
                            Dim p = CType(f, frmPromptNewInspectionClient)
                            p.cboClients.Select()
@@ -406,10 +435,15 @@ Public Class InspectionTests
                            p.txtAddr1.Select()
                            p.btnCreate.PerformClick()
                            noAddress = p.ErrorProvider1.GetError(p.txtAddr1)
+                           p.cboClients.Text = ""
+                           p.txtAddr1.Text = "5 Elm St"
+                           p.btnCreate.PerformClick()
+                           noClient = p.ErrorProvider1.GetError(p.cboClients) & "|" & p.ErrorProvider1.GetError(p.txtAddr1)
                            p.btnCancel.PerformClick()
                        End Sub)
         Click(Main.cmdNewInspection)
         Assert.That(noAddress, [Is].EqualTo("Address is required."))
+        Assert.That(noClient, [Is].EqualTo("Client selection is required.|"))
         Assert.That(Main.g_InspectionOpened, [Is].False)
 
         NewInspection("5 Elm St")

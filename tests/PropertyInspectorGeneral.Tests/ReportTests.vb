@@ -84,6 +84,8 @@ Public Class ReportTests
 
     <Test>
     Public Sub CoverPage_ExportsTheCoverOfTheChosenInspection()
+        ' a slash of the address is no folder of the file's name
+        DataFolder.Query("PIGData1.accdb", "UPDATE InspHeader SET Address1 = '12 1/2 Main St' WHERE ClientID = 1")
         SeedCompany("Detail", "Adobe PDF", "1, 1, 1, 1, 1, 1")
         Dim optionsEnabled As Boolean = True
         OnPrintForm(Sub(p As frmPrintInspection)
@@ -93,8 +95,8 @@ Public Class ReportTests
         Click(Main.cmdCoverPage)
 
         Assert.That(optionsEnabled, [Is].False)
-        Dim text = File.ReadAllText(Path.Combine(saveTo, "12 Main St_Cover.pdf"))
-        Assert.That(text, Does.Contain("CoverPage.rpt").And.Contain("{InspHeader.ClientID}=1 and {InspHeader.Address1}='12 Main St'").And.Not.Contain("Formula field"))
+        Dim text = File.ReadAllText(Path.Combine(saveTo, "12 1-2 Main St_Cover.pdf"))
+        Assert.That(text, Does.Contain("CoverPage.rpt").And.Contain("{InspHeader.ClientID}=1 and {InspHeader.Address1}='12 1/2 Main St'").And.Not.Contain("Formula field"))
     End Sub
 
     <Test>

@@ -128,18 +128,27 @@ Public Class SetupTests
     End Sub
 
     <Test>
-    Public Sub CompanyInformation_RefusesAReportFolderThatDoesNotExist()
-        Dim refusal As String = Nothing
+    Public Sub CompanyInformation_RefusesAMissingReportFolder_StaysOpenWhenTheSaveFails()
+        Dim refusal As String = Nothing, rowsAfterFailure As String = Nothing
         OnForm(Of frmCompanyInfo)(
             Sub(c)
                 c.txtSaveToFolder.Text = Path.Combine(DataFolder.Folder, "nowhere")
                 c.btnSave.PerformClick()
                 refusal = c.ErrorProvider1.GetError(c.btnBrowse)
-                c.DialogResult = DialogResult.Cancel
+                c.txtSaveToFolder.Text = DataFolder.Folder
+                c.CoNameTextBox.Text = "Acme Inspections"
+                Db("CREATE TRIGGER NoCompany BEFORE INSERT ON Company BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+                c.btnSave.PerformClick()
+                rowsAfterFailure = Main.PIGData1DataSet.Tables("Company").Rows.Count & "|" & Db("SELECT COUNT(*) FROM Company")
+                Db("DROP TRIGGER NoCompany")
+                c.btnSave.PerformClick()
             End Sub)
         Click(Main.cmdCompanyInfo)
         Assert.That(refusal, [Is].EqualTo("Folder not found."))
-        Assert.That(Db("SELECT COUNT(*) FROM Company"), [Is].EqualTo(0))
+        Assert.That(rowsAfterFailure, [Is].EqualTo("0|0"))
+        Assert.That(Dialogs.Messages.Skip(1).First(), Does.EndWith("Company Information Update - Failed"))
+        Assert.That(Dialogs.Messages.Last(), Does.EndWith("Company Information saved successfully."))
+        Assert.That(Db("SELECT CoName FROM Company"), [Is].EqualTo("Acme Inspections"))
     End Sub
 
     <Test>
@@ -187,13 +196,16 @@ Public Class SetupTests
                 d.txtDescription.Text = "Fair"
                 d.btnOK.PerformClick()
                 refusal = d.ErrorProvider1.GetError(d.txtID)
+                d.txtID.Text = "C1"
+                d.btnOK.PerformClick()
                 d.txtID.Text = "F"
                 d.btnOK.PerformClick()
             End Sub)
         Forms.frmConditions.btnAdd.PerformClick()
         Forms.frmConditions.btnAdd.PerformClick()
         Assert.That(refusal, [Is].EqualTo("ID is required."))
-        Assert.That(Dialogs.Messages, [Is].EqualTo({"Conditions: You have reached the maximum limit of 20 conditions. No more can be added."}))
+        Assert.That(Dialogs.Messages(0), Does.StartWith("Add Condition: Add condition failed with error: "))
+        Assert.That(Dialogs.Messages.Skip(1), [Is].EqualTo({"Conditions: You have reached the maximum limit of 20 conditions. No more can be added."}))
         Assert.That(Db("SELECT COUNT(*) FROM Conditions"), [Is].EqualTo(20))
     End Sub
 
@@ -212,11 +224,17 @@ Public Class SetupTests
                 s.lstboxSections.SelectedIndex = 2
                 s.btnDelete.PerformClick()
                 Drag(s.lstboxSections, 2, 0)
+                Db("CREATE TRIGGER NoGarage BEFORE INSERT ON PropertySections WHEN NEW.SectionName = 'Garage' BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
                 s.btnSave.PerformClick()
+                Db("DROP TRIGGER NoGarage")
+                s.btnSave.PerformClick()
+                s.DialogResult = DialogResult.Cancel
             End Sub)
         Click(Main.cmdSectionEditor)
         Assert.That(listed, [Is].EqualTo({"Roof", "Attic", "Yard"}))
-        Assert.That(Dialogs.Said("Property Sections List saved successfully."))
+        Assert.That(Dialogs.Messages.Count, [Is].EqualTo(2))
+        Assert.That(Dialogs.Messages(0), Does.StartWith("Save Template: Insert failed with error: "))
+        Assert.That(Dialogs.Messages(1), [Is].EqualTo("Save Sections: Property Sections List saved successfully."))
         Assert.That(Db("SELECT group_concat(SectionNumber || ':' || SectionName, ', ') FROM PropertySections"), [Is].EqualTo("0:Garage, 1:Roof, 2:Attic and Insulation"))
     End Sub
 

@@ -57,11 +57,11 @@ Public Class UtilityTests
     End Sub
 
     <Test>
-    Public Sub Backup_NeedsNameAndFolder_AndOverwritesOnlyWhenAsked()
+    Public Sub Backup_NeedsNameAndFolder_AndOverwritesOnlyWhenAskedAndTheDatabaseIsThere()
         Dim zipPath = Path.Combine(DataFolder.Folder, "May.zip")
         File.WriteAllText(zipPath, "old")
         Dim errors As New List(Of String), afterNo As String = Nothing
-        Dialogs.Answer("No", "Yes")
+        Dialogs.Answer("No", "Yes", "OK", "Yes")
         BackupRestore(Sub(b)
                           b.btnOK.PerformClick()
                           errors.Add(b.ErrorProvider1.GetError(b.lblZip))
@@ -72,10 +72,16 @@ Public Class UtilityTests
                           b.btnOK.PerformClick()
                           afterNo = File.ReadAllText(zipPath)
                           b.btnOK.PerformClick()
+                          b.txtFileName.Text = "May"
+                          b.txtFolder.Text = DataFolder.Folder
+                          File.Move(Live, Live & ".away")
+                          b.btnOK.PerformClick()
+                          File.Move(Live & ".away", Live)
                       End Sub)
         Assert.That(errors, [Is].EqualTo({"Backup File Name is required.", "Save Location Folder is required."}))
         Assert.That(afterNo, [Is].EqualTo("old"))
-        Assert.That(Dialogs.Messages.Where(Function(m) m.StartsWith("File Already Exists:")).Count(), [Is].EqualTo(2))
+        Assert.That(Dialogs.Messages.Where(Function(m) m.StartsWith("File Already Exists:")).Count(), [Is].EqualTo(3))
+        Assert.That(Dialogs.Messages.Last(), [Is].EqualTo("Error: Property Inspector General database file not found."))
         Assert.That(Ionic.Zip.ZipFile.Read(zipPath).EntryFileNames, [Is].EqualTo({"PIGData1.accdb"}))
     End Sub
 
@@ -103,15 +109,25 @@ Public Class UtilityTests
     End Sub
 
     <Test>
-    Public Sub Restore_NotConfirmed_LeavesTheLiveDatabase()
+    Public Sub Restore_NotConfirmed_MissingFile_FileWithoutTheDatabase_LeaveTheLiveDatabase()
         Dim before = File.ReadAllBytes(Live)
-        Dialogs.Answer("No")
+        Dim other = Path.Combine(DataFolder.Folder, "other.zip")
+        Using zip As New Ionic.Zip.ZipFile(other)
+            zip.AddEntry("notes.txt", "not a database")
+            zip.Save()
+        End Using
+        Dialogs.Answer("No", "Yes", "OK", "Yes")
         BackupRestore(Sub(b)
                           b.rdoRestore.Checked = True
                           b.txtFileName.Text = Path.Combine(DataFolder.Folder, "missing.zip")
                           b.btnOK.PerformClick()
+                          b.btnOK.PerformClick()
+                          b.txtFileName.Text = other
+                          b.btnOK.PerformClick()
                       End Sub)
         Assert.That(Dialogs.Said("Are you sure you want to restore?"))
+        Assert.That(Dialogs.Messages(2), Does.StartWith("Restore Error: Restore ended with error: "))
+        Assert.That(Dialogs.Messages.Last(), [Is].EqualTo("Restore Error: Property Inspector General database file not found in " & other & "."))
         Assert.That(File.ReadAllBytes(Live), [Is].EqualTo(before))
         Assert.That(File.Exists(Path.Combine(DataFolder.Folder, "PIGData1_Backup_Before_Restore.accdb")), [Is].False)
     End Sub
