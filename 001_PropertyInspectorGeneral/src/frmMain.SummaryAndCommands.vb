@@ -304,8 +304,8 @@ Partial Public Class frmMain
 
 
     Private Sub cmdReqPermLicenseCode_Click(ByVal sender As Object, ByVal e As Janus.Windows.Ribbon.CommandEventArgs) Handles cmdReqPermLicenseCode.Click
-        ' The field is a String, so the number is stored as the text "2".
-        g_SelectedOutputOption = 2
+        ' The field is a String, so ADOBE is stored as the text "2".
+        g_SelectedOutputOption = mReportOutputOption.ADOBE
         ' Both values must be set before ShowReport, because the report view reads them when it
         ' builds the report.
         g_ReportName = "RequestPermLicenseCode.rpt"

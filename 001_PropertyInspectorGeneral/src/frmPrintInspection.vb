@@ -252,9 +252,9 @@ Public Class frmPrintInspection
         If btnPDF.Checked = True Then
             ' The output option is set before validation, so it changes even when the print is
             ' refused.
-            frmMain.g_SelectedOutputOption = 2
+            frmMain.g_SelectedOutputOption = frmMain.mReportOutputOption.ADOBE
         ElseIf btnMSWord.Checked = True Then
-            frmMain.g_SelectedOutputOption = 3
+            frmMain.g_SelectedOutputOption = frmMain.mReportOutputOption.WORD
         End If
 
         If ValidateForm() Then

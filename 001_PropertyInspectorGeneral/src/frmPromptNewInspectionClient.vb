@@ -17,15 +17,14 @@ Public Class frmPromptNewInspectionClient
         ' Checked after the fill, so zero rows here means no client records at all.
         If frmMain.PIGData1DataSet.Clients.Rows.Count = 0 Then
             MsgBox("No client records have been set up.  You have to set up client records " & vbNewLine & "before you can create new inspection reports.", MsgBoxStyle.OkOnly, "Open Inspection")
-            ' 2 is DialogResult.Cancel; a successful Create returns 1 (OK).
-            Me.DialogResult = 2
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
             Me.Close()
         End If
         Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.DialogResult = 2
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
 
@@ -39,7 +38,7 @@ Public Class frmPromptNewInspectionClient
             frmInspectionGeneral.txtFirstName.Text = txtFirstName.Text
             frmInspectionGeneral.txtPhone1.Text = txtPhone1.Text
             frmInspectionGeneral.txtAddr1.Text = txtAddr1.Text
-            Me.DialogResult = 1
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub

@@ -18,7 +18,7 @@ Public Class frmRptHODocs
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        frmMain.g_SelectedOutputOption = CStr(2)
+        frmMain.g_SelectedOutputOption = frmMain.mReportOutputOption.ADOBE
 
         ' The three buttons share gbxOptions, so only one is checked, and Load checks the first,
         ' so one branch always runs. If none matched, g_ReportName would keep its earlier value.
