@@ -233,7 +233,7 @@ Public Class frmBackupRestore
 
         ofd = New OpenFileDialog
         ofd.Title = "Select the file that you want to restore."
-        ofd.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.MyComputer).ToString
+        ofd.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.MyComputer)
         ofd.Filter = "Backup Files (*.zip)|*.zip"
         If ofd.ShowDialog() = DialogResult.OK Then
             txtFileName.Text = ofd.FileName

@@ -28,67 +28,67 @@ Public Class frmCompanyInfo
             If CompanyRow.IsNull("CoName") = False Then
                 ' The IsNull checks come first because the typed row properties throw a
                 ' StrongTypingException when the column holds DBNull.
-                CoNameTextBox.Text = CompanyRow.CoName.ToString
+                CoNameTextBox.Text = CompanyRow.CoName
             Else
                 CoNameTextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoContact") = False Then
-                txtContactName.Text = CompanyRow.CoContact.ToString
+                txtContactName.Text = CompanyRow.CoContact
             Else
                 txtContactName.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoAddr1") = False Then
-                CoAddr1TextBox.Text = CompanyRow.CoAddr1.ToString
+                CoAddr1TextBox.Text = CompanyRow.CoAddr1
             Else
                 CoAddr1TextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoAddr2") = False Then
-                CoAddr2TextBox.Text = CompanyRow.CoAddr2.ToString
+                CoAddr2TextBox.Text = CompanyRow.CoAddr2
             Else
                 CoAddr2TextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoAddr3") = False Then
-                CoAddr3TextBox.Text = CompanyRow.CoAddr3.ToString
+                CoAddr3TextBox.Text = CompanyRow.CoAddr3
             Else
                 CoAddr3TextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoPhone") = False Then
-                CoPhoneTextBox.Text = CompanyRow.CoPhone.ToString
+                CoPhoneTextBox.Text = CompanyRow.CoPhone
             Else
                 CoPhoneTextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoFax") = False Then
-                CoFaxTextBox.Text = CompanyRow.CoFax.ToString
+                CoFaxTextBox.Text = CompanyRow.CoFax
             Else
                 CoFaxTextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoEmail") = False Then
-                CoEmailTextBox.Text = CompanyRow.CoEmail.ToString
+                CoEmailTextBox.Text = CompanyRow.CoEmail
             Else
                 CoEmailTextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoEmail") = False Then
-                CoEmailTextBox.Text = CompanyRow.CoEmail.ToString
+                CoEmailTextBox.Text = CompanyRow.CoEmail
             Else
                 CoEmailTextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoWebSite") = False Then
-                CoWebSiteTextBox.Text = CompanyRow.CoWebSite.ToString
+                CoWebSiteTextBox.Text = CompanyRow.CoWebSite
             Else
                 CoWebSiteTextBox.Text = String.Empty
             End If
 
             If CompanyRow.IsNull("CoLicenses") = False Then
-                CoLicenses.Text = CompanyRow.CoLicenses.ToString
+                CoLicenses.Text = CompanyRow.CoLicenses
             Else
                 CoLicenses.Text = String.Empty
             End If
@@ -112,7 +112,7 @@ Public Class frmCompanyInfo
             End If
 
             If CompanyRow.IsNull("CoLogoPath") = False Then
-                txtLogoPath.Text = CompanyRow.CoLogoPath.ToString
+                txtLogoPath.Text = CompanyRow.CoLogoPath
                 ' The path is shown even when the file is missing; only the picture is cleared.
                 If File.Exists(txtLogoPath.Text) Then
                     Dim myImage As Image   'stores the image in memory
@@ -188,7 +188,7 @@ Public Class frmCompanyInfo
             End If
 
             If CompanyRow.IsNull("CoSaveToFolder") = False Then
-                txtSaveToFolder.Text = CompanyRow.CoSaveToFolder.ToString
+                txtSaveToFolder.Text = CompanyRow.CoSaveToFolder
             Else
                 txtSaveToFolder.Text = String.Empty
             End If
@@ -237,20 +237,20 @@ Public Class frmCompanyInfo
                     ' The insert and update branches each assign every column; a new column must
                     ' be added to both lists.
                     CompanyRow.CoContact = txtContactName.Text
-                    CompanyRow.CoAddr1 = CoAddr1TextBox.Text.ToString
-                    CompanyRow.CoAddr2 = CoAddr2TextBox.Text.ToString
-                    CompanyRow.CoAddr3 = CoAddr3TextBox.Text.ToString
-                    CompanyRow.CoPhone = CoPhoneTextBox.Text.ToString
-                    CompanyRow.CoFax = CoFaxTextBox.Text.ToString
-                    CompanyRow.CoEmail = CoEmailTextBox.Text.ToString
-                    CompanyRow.CoWebSite = CoWebSiteTextBox.Text.ToString
-                    CompanyRow.CoLicenses = CoLicenses.Text.ToString
-                    CompanyRow.CoEmailServerOut = txtOutgoingServer.Text.ToString
-                    CompanyRow.CoEmailReplyTo = txtReplyToAddr.Text.ToString
-                    CompanyRow.CoDefaultMsg = txtDefaultMsg.Text.ToString
-                    CompanyRow.CoLogoPath = txtLogoPath.Text.ToString
-                    CompanyRow.CoDefaultReportType = cboReportType.Text.ToString
-                    CompanyRow.CoDefaultOutput = cboReportOutput.Text.ToString
+                    CompanyRow.CoAddr1 = CoAddr1TextBox.Text
+                    CompanyRow.CoAddr2 = CoAddr2TextBox.Text
+                    CompanyRow.CoAddr3 = CoAddr3TextBox.Text
+                    CompanyRow.CoPhone = CoPhoneTextBox.Text
+                    CompanyRow.CoFax = CoFaxTextBox.Text
+                    CompanyRow.CoEmail = CoEmailTextBox.Text
+                    CompanyRow.CoWebSite = CoWebSiteTextBox.Text
+                    CompanyRow.CoLicenses = CoLicenses.Text
+                    CompanyRow.CoEmailServerOut = txtOutgoingServer.Text
+                    CompanyRow.CoEmailReplyTo = txtReplyToAddr.Text
+                    CompanyRow.CoDefaultMsg = txtDefaultMsg.Text
+                    CompanyRow.CoLogoPath = txtLogoPath.Text
+                    CompanyRow.CoDefaultReportType = cboReportType.Text
+                    CompanyRow.CoDefaultOutput = cboReportOutput.Text
 
                     'Add the default options
                     If chkIncludeCover.Checked = True Then
@@ -283,7 +283,7 @@ Public Class frmCompanyInfo
                     Else
                         CompanyRow.CoIncludeDisclaimer = False
                     End If
-                    CompanyRow.CoSaveToFolder = txtSaveToFolder.Text.ToString
+                    CompanyRow.CoSaveToFolder = txtSaveToFolder.Text
 
                     'Add the row to the table
                     frmMain.PIGData1DataSet.Tables("Company").Rows.Add(CompanyRow)
@@ -437,7 +437,7 @@ Public Class frmCompanyInfo
         Dim myImage As Image   'stores the image in memory
 
         'Get the dialog box
-        OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyPictures).ToString()
+        OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyPictures)
         ' All Files is listed first, so it is the filter selected when the dialog opens.
         OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
 

@@ -146,7 +146,7 @@ Public Class frmInspectionGeneral
     Private Sub btnPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPicture.Click
 
         OpenFileDialog1.InitialDirectory = Environment.GetFolderPath _
-             (Environment.SpecialFolder.MyPictures).ToString
+             (Environment.SpecialFolder.MyPictures)
         OpenFileDialog1.Filter = _
              "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
         OpenFileDialog1.FileName = String.Empty

@@ -89,36 +89,36 @@ Public Class frmInspectionPictures
                     ' string and matches nothing.
                     PicID = tblPicturesDataTable.Rows(i - 1).Item("PicID").ToString
 
-                    If PicID = CStr(1) Then
+                    If PicID = "1" Then
                         ' A null PicPath or PicCaption becomes an empty string through ToString,
                         ' leaving that box empty.
                         txtPic1.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic1.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(2) Then
+                    ElseIf PicID = "2" Then
                         txtPic2.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic2.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(3) Then
+                    ElseIf PicID = "3" Then
                         txtPic3.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic3.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(4) Then
+                    ElseIf PicID = "4" Then
                         txtPic4.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic4.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(5) Then
+                    ElseIf PicID = "5" Then
                         txtPic5.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic5.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(6) Then
+                    ElseIf PicID = "6" Then
                         txtPic6.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic6.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(7) Then
+                    ElseIf PicID = "7" Then
                         txtPic7.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic7.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(8) Then
+                    ElseIf PicID = "8" Then
                         txtPic8.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic8.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(9) Then
+                    ElseIf PicID = "9" Then
                         txtPic9.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic9.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
-                    ElseIf PicID = CStr(10) Then
+                    ElseIf PicID = "10" Then
                         txtPic10.Text = tblPicturesDataTable.Rows(i - 1).Item("PicPath").ToString
                         txtCaptionPic10.Text = tblPicturesDataTable.Rows(i - 1).Item("PicCaption").ToString
                     End If
@@ -1141,7 +1141,7 @@ Public Class frmInspectionPictures
 
         ' The dialog is set up again on every click because OpenFileDialog1 is shared by all ten
         ' Browse buttons.
-        OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+        OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
         ' The first filter, All Files, is selected by default, so any file type can be picked.
         OpenFileDialog1.Filter = "All Files|*.*|Bitmap Files(*.bmp)|*.bmp|JPG Files (*.jpg)|*.jpg|PNG Files(*.png)|*.png"
         ' Cleared so the dialog does not prefill the file picked for another slot.
@@ -1185,7 +1185,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             ' This filter list also offers GIF, unlike the one for slot 1. All Files is still
             ' selected by default.
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
@@ -1224,7 +1224,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1259,7 +1259,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1294,7 +1294,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1333,7 +1333,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1367,7 +1367,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1401,7 +1401,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1437,7 +1437,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 
@@ -1471,7 +1471,7 @@ Public Class frmInspectionPictures
             MsgBox("Please load pictures from top to bottom.", MsgBoxStyle.Exclamation, "Picture")
             Exit Sub
         Else
-            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures).ToString
+            OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             OpenFileDialog1.Filter = "All Files|*.*|JPG Files (*.jpg)|*.jpg|GIF Files(*.gif)|*.gif|Bitmap Files(*.bmp)|*.bmp|PNG Files(*.png)|*.png"
             OpenFileDialog1.FileName = String.Empty
 

@@ -30,7 +30,7 @@ Partial Public Class frmMain
         Dim objCommand As OleDbCommand
         Dim myException As Exception
 
-        lstboxTemp = CType((CType(frmInspectionDetails.UiTab1.SelectedTab, Control)).Controls.Item("lstboxNotes"), ListBox)
+        lstboxTemp = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("lstboxNotes"), ListBox)
         ' Only the first 30 notes are saved and any beyond that are dropped. With an empty list
         ' the slots stay Nothing and become empty strings when bound below.
         If lstboxTemp.Items.Count > 0 Then
@@ -42,7 +42,7 @@ Partial Public Class frmMain
                 End If
             Next
         End If
-        cboCondition = CType((CType(frmInspectionDetails.UiTab1.SelectedTab, Control)).Controls.Item("cboCondition"), UIComboBox)
+        cboCondition = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("cboCondition"), UIComboBox)
 
         Try
             objConnection = New OleDbConnection(My.Settings.PIGData1ConnectionString)
@@ -64,7 +64,7 @@ Partial Public Class frmMain
                 objCommand.Parameters.AddWithValue("@TabKey", frmInspectionDetails.UiTab1.SelectedTab.Text)
                 objCommand.Parameters.AddWithValue("@TabID", frmInspectionDetails.UiTab1.SelectedTab.Index)
                 objCommand.Parameters.AddWithValue("@Condition", cboCondition.Text)
-                objCommand.Parameters.AddWithValue("@TemplateComments", (CType(frmInspectionDetails.UiTab1.SelectedTab, Control)).Controls.Item("txtTempComments").Text)
+                objCommand.Parameters.AddWithValue("@TemplateComments", frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("txtTempComments").Text)
                 For x = 0 To 29
                     ' Turns Nothing into an empty string, so unfilled note lines are stored as
                     ' empty strings rather than NULL.
@@ -107,7 +107,7 @@ Partial Public Class frmMain
         Dim objCommand As OleDbCommand
         Dim myException As Exception
 
-        lstboxTemp = CType((CType(frmInspectionDetails.UiTab1.SelectedTab, Control)).Controls.Item("lstboxNotes"), ListBox)
+        lstboxTemp = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("lstboxNotes"), ListBox)
 
         If lstboxTemp.Items.Count > 0 Then
             For x = 0 To 29
@@ -120,7 +120,7 @@ Partial Public Class frmMain
             Next
         End If
 
-        cboCondition = CType((CType(frmInspectionDetails.UiTab1.SelectedTab, Control)).Controls.Item("cboCondition"), UIComboBox)
+        cboCondition = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("cboCondition"), UIComboBox)
 
         Try
             objConnection = New OleDbConnection(My.Settings.PIGData1ConnectionString)
@@ -179,7 +179,7 @@ Partial Public Class frmMain
                 objCommand.Parameters.AddWithValue("@TabKey", frmInspectionDetails.UiTab1.SelectedTab.Text)
                 objCommand.Parameters.AddWithValue("@TabID", frmInspectionDetails.UiTab1.SelectedTab.Index)
                 objCommand.Parameters.AddWithValue("@Condition", cboCondition.Text)
-                objCommand.Parameters.AddWithValue("@TemplateComments", (CType(frmInspectionDetails.UiTab1.SelectedTab, Control)).Controls.Item("txtTempComments").Text)
+                objCommand.Parameters.AddWithValue("@TemplateComments", frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("txtTempComments").Text)
                 For x = 0 To 29
                     objCommand.Parameters.AddWithValue("@LstBoxItem" & (x + 1), If(sListBoxItems(x), String.Empty))
                 Next

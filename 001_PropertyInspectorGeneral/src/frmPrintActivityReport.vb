@@ -89,7 +89,7 @@ Public Class frmPrintActivityReport
 
         ' Crystal range formula; month 3 and day 5 pad to "03" and "05", giving Date(yyyy, 03,
         ' 05).
-        frmMain.g_ReportSQL = "{InspHeader.InspDate} in Date(" & sFromDateYear & ", " & sFromDateMonth.ToString.PadLeft(2, "0") & ", " & sFromDateDay.ToString.PadLeft(2, "0") & ") to Date(" & sToDateYear & ", " & sToDateMonth.ToString.PadLeft(2, "0") & ", " & sToDateDay.ToString.PadLeft(2, "0") & ")"
+        frmMain.g_ReportSQL = "{InspHeader.InspDate} in Date(" & sFromDateYear & ", " & sFromDateMonth.PadLeft(2, "0") & ", " & sFromDateDay.PadLeft(2, "0") & ") to Date(" & sToDateYear & ", " & sToDateMonth.PadLeft(2, "0") & ", " & sToDateDay.PadLeft(2, "0") & ")"
         Debug.Print(frmMain.g_ReportSQL)
 
     End Sub

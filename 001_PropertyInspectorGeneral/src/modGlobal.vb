@@ -172,11 +172,11 @@ Module modGlobal
             Dim objRow As PIGData1DataSet.CompanyRow
             objRow = CType(frmMain.PIGData1DataSet.Tables("Company").Rows(0), PIGData1DataSet.CompanyRow)
             If Not objRow.IsNull("CoName") Then
-                frmMain.g_CmpName = objRow.CoName.ToString
+                frmMain.g_CmpName = objRow.CoName
             Else : frmMain.g_CmpName = String.Empty
             End If
             If Not objRow.IsNull("CoSaveToFolder") Then
-                frmMain.g_InspectionReportPath = objRow.CoSaveToFolder.ToString
+                frmMain.g_InspectionReportPath = objRow.CoSaveToFolder
             Else : frmMain.g_InspectionReportPath = String.Empty
             End If
         End If

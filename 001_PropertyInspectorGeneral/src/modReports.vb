@@ -6,7 +6,7 @@ Module modReports
         'Set all formulas fields
         Dim FormulaFields As FormulaFieldDefinitions = frmReportView.boReportDocument.DataDefinition.FormulaFields
 
-        Select Case CType(frmReportView, Form).Text
+        Select Case frmReportView.Text
             Case "Print Inspection - Summary"
 
                 'Picture path of the open inspection.
