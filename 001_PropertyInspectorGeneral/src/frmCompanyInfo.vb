@@ -115,11 +115,9 @@ Public Class frmCompanyInfo
                 txtLogoPath.Text = CompanyRow.CoLogoPath
                 ' The path is shown even when the file is missing; only the picture is cleared.
                 If File.Exists(txtLogoPath.Text) Then
-                    Dim myImage As Image   'stores the image in memory
                     ' Image.FromFile keeps the file open until the image is disposed, so the logo
                     ' file stays locked while it is displayed.
-                    myImage = Image.FromFile(txtLogoPath.Text)
-                    picCompanyLogo.Image = myImage
+                    picCompanyLogo.Image = Image.FromFile(txtLogoPath.Text)
                 Else
                     picCompanyLogo.Image = Nothing    'This clears the image pic box
                 End If

@@ -59,8 +59,6 @@ Public Class frmConditions
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim Found As Boolean
-
         Cursor = Cursors.WaitCursor
         ' The limit of 20 counts the rows shown in the grid.
         If Me.grdEX1.RowCount = 20 Then
@@ -74,9 +72,9 @@ Public Class frmConditions
 
         ' txtID is read before the Dispose call below.
         If frmConditionsDetail.ShowDialog("Add") = Windows.Forms.DialogResult.OK Then
-            Found = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, frmConditionsDetail.txtID.Text, -1, 1)
+            Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, frmConditionsDetail.txtID.Text, -1, 1)
         Else
-            Found = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, tmpConditionID, -1, 1)
+            Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, tmpConditionID, -1, 1)
         End If
         ' Disposing the default instance makes the next use of frmConditionsDetail create a fresh
         ' form.
@@ -89,7 +87,6 @@ Public Class frmConditions
         Dim msg As String
         Dim msgResult As DialogResult
         Dim selRow As Janus.Windows.GridEX.GridEXRow
-        Dim errTrap As System.Exception
 
         Cursor = Cursors.WaitCursor
 
@@ -115,8 +112,7 @@ Public Class frmConditions
                 frmMain.ConditionsTableAdapter.Update(frmMain.PIGData1DataSet.Conditions)
                 frmMain.PIGData1DataSet.Conditions.AcceptChanges()
             Catch ex As System.Exception
-                errTrap = ex
-                MsgBox("Database update failed with error: " + errTrap.Message, MsgBoxStyle.OkOnly, "Delete Condition")
+                MsgBox("Database update failed with error: " + ex.Message, MsgBoxStyle.OkOnly, "Delete Condition")
             End Try
         End If
 
@@ -136,7 +132,7 @@ Public Class frmConditions
             ' Refetch shows the edited values. The row is then found again by the ID held before
             ' the edit.
             Me.grdEX1.Refetch()
-            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, Me.tmpConditionID, -1, 1)
+            Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, Me.tmpConditionID, -1, 1)
         End If
         frmConditionsDetail.Dispose()
         Cursor = Cursors.Default
@@ -153,7 +149,7 @@ Public Class frmConditions
         End If
         If frmConditionsDetail.ShowDialog("Edit") = Windows.Forms.DialogResult.OK Then
             ' This path reselects by the ID in the detail form, not by the stored ID.
-            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, frmConditionsDetail.txtID.Text, -1, 1)
+            Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("ID"), Janus.Windows.GridEX.ConditionOperator.Equal, frmConditionsDetail.txtID.Text, -1, 1)
         End If
         frmConditionsDetail.Dispose()
         Cursor = Cursors.Default

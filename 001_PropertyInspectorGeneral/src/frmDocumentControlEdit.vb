@@ -413,15 +413,13 @@ Public Class frmDocumentControlEdit
 
         Dim start As Integer = txtEditText.SelectionStart
         Dim length As Integer = txtEditText.SelectionLength
-        Dim newFont As Font
         If txtEditText.SelectionFont Is Nothing Then
             txtEditText.SelectionFont = txtEditText.Font
         End If
         ' SelectionFont is Nothing across mixed fonts, and falling back to the box's own Font
         ' replaces any mixed size and style with one value. CInt rounds the size, so 9.75 becomes
         ' 10.
-        newFont = New Font(cboFonts.SelectedItem.Text, CInt(txtEditText.SelectionFont.Size), txtEditText.SelectionFont.Style)
-        txtEditText.SelectionFont = newFont
+        txtEditText.SelectionFont = New Font(cboFonts.SelectedItem.Text, CInt(txtEditText.SelectionFont.Size), txtEditText.SelectionFont.Style)
         txtEditText.Focus()
         txtEditText.[Select]()
         ' Re-selecting the saved range keeps the user's highlight after the focus moves back from

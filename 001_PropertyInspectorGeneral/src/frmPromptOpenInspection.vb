@@ -62,9 +62,7 @@ Public Class frmPromptOpenInspection
         Dim Column As Janus.Windows.GridEX.GridEXColumn
         Column = Me.grdEX1.RootTable.Columns("ClientID")
         Column.HasValueList = True
-        Dim c As Janus.Windows.GridEX.GridEXValueListItemCollection
-        c = Column.ValueList
-        c.PopulateValueList(frmMain.PIGData1DataSet.Clients.DefaultView, "ID", "FirstName1")
+        Column.ValueList.PopulateValueList(frmMain.PIGData1DataSet.Clients.DefaultView, "ID", "FirstName1")
 
     End Sub
 
@@ -73,9 +71,7 @@ Public Class frmPromptOpenInspection
         Dim Column As Janus.Windows.GridEX.GridEXColumn
         Column = Me.grdEX1.RootTable.Columns("ClientID2")
         Column.HasValueList = True
-        Dim c As Janus.Windows.GridEX.GridEXValueListItemCollection
-        c = Column.ValueList
-        c.PopulateValueList(frmMain.PIGData1DataSet.Clients.DefaultView, "ID", "LastName1")
+        Column.ValueList.PopulateValueList(frmMain.PIGData1DataSet.Clients.DefaultView, "ID", "LastName1")
 
     End Sub
 

@@ -45,7 +45,7 @@ Public Class frmSectionEditor
     ''' stringval must be "Add", "Edit" or "Delete". Any other value changes nothing.
     ''' </summary>
     Public Function EditNodes(ByVal stringval As String)
-        Dim i As Integer = New Integer
+        Dim i As Integer
         i = lstboxSections.SelectedIndex
         Select Case stringval
             Case "Add"

@@ -8,8 +8,7 @@ Public Class frmTempTest2
         Me.lstboxNotes.Items.Clear()
         Me.lstboxNotesNumbers.Items.Clear()
         For i As Integer = 1 To 10
-            Dim iNotes As String = "Item" & i
-            Me.lstboxNotes.Items.Add(iNotes)
+            Me.lstboxNotes.Items.Add("Item" & i)
             Me.lstboxNotesNumbers.Items.Add(i)
         Next i
 
@@ -18,8 +17,7 @@ Public Class frmTempTest2
 
         Me.lstboxPreDefined.Items.Clear()
         For i As Integer = 1 To 10
-            Dim itemp As String = "Pre-Defined" & i
-            Me.lstboxPreDefined.Items.Add(itemp)
+            Me.lstboxPreDefined.Items.Add("Pre-Defined" & i)
         Next
     End Sub
 

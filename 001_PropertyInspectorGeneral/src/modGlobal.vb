@@ -55,8 +55,7 @@ Module modGlobal
         If ODBCString.Contains("|DataDirectory|") Then
             Return Application.StartupPath
         Else
-            Dim temp As New System.IO.FileInfo(Mid(ODBCString, intPosition, Len(ODBCString) - intPosition + 1))
-            Return temp.DirectoryName
+            Return New System.IO.FileInfo(Mid(ODBCString, intPosition, Len(ODBCString) - intPosition + 1)).DirectoryName
         End If
 
 
