@@ -377,16 +377,16 @@ Public Class frmDocumentControlEdit
         txtEditText.Focus()
     End Sub
 
-    Private Sub ChangeSelectionStyle(ByVal [style] As FontStyle)
+    Private Sub ChangeSelectionStyle(ByVal style As FontStyle)
         Dim start As Integer = txtEditText.SelectionStart
         Dim length As Integer = txtEditText.SelectionLength
         For i As Integer = 0 To length - 1
-            txtEditText.[Select](start + i, 1)
+            txtEditText.Select(start + i, 1)
             ' Each character is re-fonted on its own because SelectionFont is Nothing when the
             ' selection spans mixed fonts. Xor flips the style per character rather than making
             ' the run uniform, so with "ab" where only "a" is bold, Bold leaves "a" regular and
             ' "b" bold. An empty selection skips the loop entirely.
-            txtEditText.SelectionFont = New Font(txtEditText.SelectionFont, txtEditText.SelectionFont.[Style] Xor [style])
+            txtEditText.SelectionFont = New Font(txtEditText.SelectionFont, txtEditText.SelectionFont.Style Xor style)
         Next
         txtEditText.Select(start, length)
         txtEditText.Focus()
@@ -421,10 +421,10 @@ Public Class frmDocumentControlEdit
         ' 10.
         txtEditText.SelectionFont = New Font(cboFonts.SelectedItem.Text, CInt(txtEditText.SelectionFont.Size), txtEditText.SelectionFont.Style)
         txtEditText.Focus()
-        txtEditText.[Select]()
+        txtEditText.Select()
         ' Re-selecting the saved range keeps the user's highlight after the focus moves back from
         ' the combo.
-        txtEditText.[Select](start, length)
+        txtEditText.Select(start, length)
 
     End Sub
 
@@ -442,10 +442,10 @@ Public Class frmDocumentControlEdit
         ' The sizes listed are whole numbers from 8 to 24, so a fractional size is never offered.
         txtEditText.SelectionFont = New Font(newFontOriginal.Name, CInt(cboPointSizes.SelectedItem.Text), newFontOriginal.Style)
         txtEditText.Focus()
-        txtEditText.[Select]()
+        txtEditText.Select()
         ' Select() with no arguments first makes the editor the active control, and then the
         ' original range is put back.
-        txtEditText.[Select](start, length)
+        txtEditText.Select(start, length)
 
     End Sub
 
