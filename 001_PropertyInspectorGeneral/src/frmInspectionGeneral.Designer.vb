@@ -34,7 +34,7 @@ Partial Class frmInspectionGeneral
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.lblCommets = New System.Windows.Forms.Label()
+        Me.lblAgeOfHome = New System.Windows.Forms.Label()
         Me.txtFeeCharged = New Janus.Windows.GridEX.EditControls.NumericEditBox()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.gbxInspection = New System.Windows.Forms.GroupBox()
@@ -165,16 +165,16 @@ Partial Class frmInspectionGeneral
         Me.Label10.TabIndex = 133
         Me.Label10.Text = "Agent Name"
         '
-        'lblCommets
+        'lblAgeOfHome
         '
-        Me.lblCommets.AutoSize = True
-        Me.lblCommets.BackColor = System.Drawing.Color.Transparent
-        Me.lblCommets.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCommets.Location = New System.Drawing.Point(9, 108)
-        Me.lblCommets.Name = "lblCommets"
-        Me.lblCommets.Size = New System.Drawing.Size(83, 16)
-        Me.lblCommets.TabIndex = 132
-        Me.lblCommets.Text = "Age of Home"
+        Me.lblAgeOfHome.AutoSize = True
+        Me.lblAgeOfHome.BackColor = System.Drawing.Color.Transparent
+        Me.lblAgeOfHome.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAgeOfHome.Location = New System.Drawing.Point(9, 108)
+        Me.lblAgeOfHome.Name = "lblAgeOfHome"
+        Me.lblAgeOfHome.Size = New System.Drawing.Size(83, 16)
+        Me.lblAgeOfHome.TabIndex = 132
+        Me.lblAgeOfHome.Text = "Age of Home"
         '
         'txtFeeCharged
         '
@@ -338,7 +338,7 @@ Partial Class frmInspectionGeneral
         Me.gbxInspDetails.Controls.Add(Me.txtFeeCharged)
         Me.gbxInspDetails.Controls.Add(Me.txtAddr2)
         Me.gbxInspDetails.Controls.Add(Me.Label2)
-        Me.gbxInspDetails.Controls.Add(Me.lblCommets)
+        Me.gbxInspDetails.Controls.Add(Me.lblAgeOfHome)
         Me.gbxInspDetails.Controls.Add(Me.Label10)
         Me.gbxInspDetails.Controls.Add(Me.Label15)
         Me.gbxInspDetails.Controls.Add(Me.Label11)
@@ -571,7 +571,7 @@ Partial Class frmInspectionGeneral
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents lblCommets As System.Windows.Forms.Label
+    Friend WithEvents lblAgeOfHome As System.Windows.Forms.Label
     Friend WithEvents txtFeeCharged As Janus.Windows.GridEX.EditControls.NumericEditBox
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents gbxInspection As System.Windows.Forms.GroupBox

@@ -7,7 +7,7 @@ Public Class frmInspectionGeneral
     Private tmpClientFirstName1 As String = String.Empty
     Private tmpClientLastName1 As String = String.Empty
 
-    Private Sub frmNewInspection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInspectionGeneral_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Cursor = Cursors.WaitCursor
         Me.WindowState = FormWindowState.Maximized

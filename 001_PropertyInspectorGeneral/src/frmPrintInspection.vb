@@ -3,7 +3,7 @@ Public Class frmPrintInspection
 
     Private ReportType As String = String.Empty
 
-    Private Sub frmPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintInspection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
 
         ' InspHeader is refilled on every open. Clients is filled only when it is empty, so rows
@@ -106,7 +106,7 @@ Public Class frmPrintInspection
         Return MyBase.ShowDialog()
     End Function
 
-    Private Sub frmPrint_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmPrintInspection_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The form disposes itself when it closes, so a closed instance cannot be shown again.
         Dispose()
     End Sub
