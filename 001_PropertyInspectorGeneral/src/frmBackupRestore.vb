@@ -39,7 +39,7 @@ Public Class frmBackupRestore
                     yn = MsgBox("Backup file " & sNewBackupFile & " already exists.  Overwrite it?", vbYesNo, "File Already Exists")
                     If yn = vbYes Then
                         ' The old backup is deleted only when the database is there to replace it.
-                        If File.Exists(GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb") Then File.Delete(sNewBackupFile)
+                        If File.Exists(GetDBPathFromConnectionString(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb") Then File.Delete(sNewBackupFile)
                     Else
                         Exit Sub
                     End If
@@ -47,7 +47,7 @@ Public Class frmBackupRestore
                 Try
                     'create backup file
                     Using zip As ZipFile = New ZipFile(sNewBackupFile, Console.Out)
-                        sOldFile = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"
+                        sOldFile = GetDBPathFromConnectionString(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"
                         bFileExists = File.Exists(sOldFile)
                         If bFileExists = True Then
                             ' The empty directory puts the database at the root of the archive.
@@ -85,29 +85,29 @@ Public Class frmBackupRestore
                     End If
                 End If
 
-                Dim sNewBackupFile As String
+                Dim sRestoreFile As String
                 Dim sFolder As String
-                Dim sDatabaseFolder As String
+                Dim sRestoredDatabase As String
                 Dim sDatabaseOld As String
                 Dim sDatabaseBackup As String
                 Dim bFileExists As Boolean
 
                 ' The restore path is used exactly as entered. Unlike backup, no ".zip" is
                 ' appended, so a typed name must include the extension.
-                sNewBackupFile = txtFileName.Text
-                sFolder = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\Restore"
-                sDatabaseFolder = sFolder & "\PIGData1.accdb"
+                sRestoreFile = txtFileName.Text
+                sFolder = GetDBPathFromConnectionString(My.Settings.PIGData1ConnectionString) & "\Restore"
+                sRestoredDatabase = sFolder & "\PIGData1.accdb"
                 ' Deletes any database left in the Restore folder by an earlier run. Otherwise a
                 ' zip that lacks PIGData1.accdb would leave the old extracted copy to be restored
                 ' at the end.
-                bFileExists = File.Exists(sDatabaseFolder)
+                bFileExists = File.Exists(sRestoredDatabase)
                 If bFileExists = True Then
-                    File.Delete(sDatabaseFolder)
+                    File.Delete(sRestoredDatabase)
                 End If
 
                 'unzip files to restore folder
                 Try
-                    Using zip As ZipFile = ZipFile.Read(sNewBackupFile)
+                    Using zip As ZipFile = ZipFile.Read(sRestoreFile)
                         Dim entry As ZipEntry
                         For Each entry In zip
                             entry.Extract(sFolder, CType(-1, ExtractExistingFileAction))
@@ -117,14 +117,14 @@ Public Class frmBackupRestore
                     MsgBox("Restore ended with error: " & ex.Message, , "Restore Error")
                     Exit Sub
                 End Try
-                If File.Exists(sDatabaseFolder) = False Then
-                    MsgBox("Property Inspector General database file not found in " & sNewBackupFile & ".", , "Restore Error")
+                If File.Exists(sRestoredDatabase) = False Then
+                    MsgBox("Property Inspector General database file not found in " & sRestoreFile & ".", , "Restore Error")
                     Exit Sub
                 End If
 
                 'copy files
-                sDatabaseOld = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"
-                sDatabaseBackup = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1_Backup_Before_Restore.accdb"
+                sDatabaseOld = GetDBPathFromConnectionString(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1.accdb"
+                sDatabaseBackup = GetDBPathFromConnectionString(My.Settings.PIGData1ConnectionString) & "\" & "PIGData1_Backup_Before_Restore.accdb"
                 ' The earlier pre-restore copy is removed because File.Copy below does not
                 ' overwrite.
                 bFileExists = File.Exists(sDatabaseBackup)
@@ -146,13 +146,13 @@ Public Class frmBackupRestore
                 ' Both files exist: the current database is deleted first because File.Copy
                 ' without an overwrite flag throws when the target exists. If only the extracted
                 ' file exists, it is copied straight in.
-                bFileExists = File.Exists(sDatabaseFolder) And File.Exists(sDatabaseOld)
+                bFileExists = File.Exists(sRestoredDatabase) And File.Exists(sDatabaseOld)
                 If bFileExists = True Then
                     File.Delete(sDatabaseOld)
-                    File.Copy(sDatabaseFolder, sDatabaseOld)
+                    File.Copy(sRestoredDatabase, sDatabaseOld)
                 Else
-                    If File.Exists(sDatabaseFolder) = True Then
-                        File.Copy(sDatabaseFolder, sDatabaseOld)
+                    If File.Exists(sRestoredDatabase) = True Then
+                        File.Copy(sRestoredDatabase, sDatabaseOld)
                     End If
                 End If
 

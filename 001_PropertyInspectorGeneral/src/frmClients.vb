@@ -73,7 +73,7 @@ Public Class frmClients
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         Dim SQL As String
-        Dim cn As OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim dt As DataTable
         Dim isRowFound As Boolean
 
@@ -90,10 +90,10 @@ Public Class frmClients
             ' whichever grid row is current.
             SQL = "SELECT MAX(ID) as NewClientID FROM Clients"
 
-            cn = New OleDb.OleDbDataAdapter(SQL, My.Settings.PIGData1ConnectionString)
+            da = New OleDb.OleDbDataAdapter(SQL, My.Settings.PIGData1ConnectionString)
             dt = New DataTable
 
-            cn.Fill(dt)
+            da.Fill(dt)
 
             grdEX1.CurrentRow.BeginEdit()
             grdEX1.CurrentRow.Cells("ID").Value = dt.Rows(0).Item("NewClientID").ToString

@@ -2,7 +2,7 @@ Imports System.IO
 Public Class frmCompactRepair
 
     Private Sub btnCompact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompact.Click
-        Dim sFolder As String = GetDBPathFromODBC(My.Settings.PIGData1ConnectionString)
+        Dim sFolder As String = GetDBPathFromConnectionString(My.Settings.PIGData1ConnectionString)
         Dim sDatabase As String = sFolder & "\" & "PIGData1.accdb"
         Dim sCompacted As String = sFolder & "\" & "PIGData1_Compacted.accdb"
 

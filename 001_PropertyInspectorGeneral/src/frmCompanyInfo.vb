@@ -391,14 +391,14 @@ Public Class frmCompanyInfo
         ErrorProvider1.Clear()
 
         'Check Save To Folder value
-        Dim ifolderFound As Boolean
+        Dim bFolderFound As Boolean
         ' Directory.Exists returns False for an empty string, which is why the result only counts
         ' when the text is not empty.
-        ifolderFound = System.IO.Directory.Exists(txtSaveToFolder.Text)
+        bFolderFound = System.IO.Directory.Exists(txtSaveToFolder.Text)
 
         'Check report output folder
         If txtSaveToFolder.Text <> String.Empty Then
-            If ifolderFound = False Then
+            If bFolderFound = False Then
                 ' The error icon is placed on the Browse button, not on the text box.
                 ErrorProvider1.SetError(btnBrowse, "Folder not found.")
                 UiTab1.SelectedTab = UiTabPage4

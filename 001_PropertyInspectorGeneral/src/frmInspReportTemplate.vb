@@ -99,14 +99,14 @@ Public Class frmInspReportTemplate
     End Sub
 
     ''' <summary>
-    ''' stringval is "Add", "Edit" or "Delete"; the text is asked for with frmPromptEditListBoxItem.
+    ''' strAction is "Add", "Edit" or "Delete"; the text is asked for with frmPromptEditListBoxItem.
     ''' </summary>
-    Private Sub EditListBoxItems(ByVal stringval As String)
+    Private Sub EditListBoxItems(ByVal strAction As String)
         Dim idx As Integer = lstboxItems.SelectedIndex
 
         If iSection = -1 Then Exit Sub
 
-        Select Case stringval
+        Select Case strAction
             Case "Add"
                 ' The Template table holds 30 items per section.
                 If lstboxItems.Items.Count >= 30 Then

@@ -38,10 +38,10 @@ Public Class frmInspectionDetails
     End Sub
 
     Private Sub LoadTabPages()
-        Dim i As TreeNode
+        Dim node As TreeNode
         ' Nodes come in depth-first order, each parent before its children, and that order becomes
         ' the tab order.
-        For Each i In GetAllNodes(frmMain.tvwDetails)
+        For Each node In GetAllNodes(frmMain.tvwDetails)
             Dim UiTabPage1 As New Janus.Windows.UI.Tab.UITabPage
             Dim label1 As New System.Windows.Forms.Label
             Dim chkBox1 As New System.Windows.Forms.CheckBox
@@ -51,9 +51,9 @@ Public Class frmInspectionDetails
 
             UiTab1.TabPages.Add(UiTabPage1)
 
-            UiTabPage1.Text = i.Text
-            UiTabPage1.Key = i.Text
-            UiTabPage1.Tag = i.Text
+            UiTabPage1.Text = node.Text
+            UiTabPage1.Key = node.Text
+            UiTabPage1.Tag = node.Text
 
             ' label location on screen
             label1.Location = New Point(10, 10)
@@ -62,7 +62,7 @@ Public Class frmInspectionDetails
             label1.Name = "lbl" + UiTabPage1.Text
             label1.Font = New Font("Arial", 12, FontStyle.Bold)
             label1.BackColor = Color.Transparent
-            label1.Text = i.Text
+            label1.Text = node.Text
             label1.AutoSize = True
 
             ' chkbox
@@ -481,14 +481,14 @@ Public Class frmInspectionDetails
 
 
     ''' <summary>
-    ''' stringval selects "Add", "Edit" or "Delete", and any other value does nothing. Edit and
+    ''' strAction selects "Add", "Edit" or "Delete", and any other value does nothing. Edit and
     ''' Delete need a selected note and show a warning otherwise.
     ''' </summary>
-    Function EditListBoxItems(ByVal stringval As String, ByVal tbpSelected As String, ByVal ctrl As ListBox, ByVal ctrl2 As ListBox)
-        Dim x As Integer = Nothing
-        x = ctrl.SelectedIndex
+    Function EditListBoxItems(ByVal strAction As String, ByVal tbpSelected As String, ByVal ctrl As ListBox, ByVal ctrl2 As ListBox)
+        Dim iIndex As Integer = Nothing
+        iIndex = ctrl.SelectedIndex
         Dim i As Integer
-        Select Case stringval
+        Select Case strAction
             Case "Add"
 
                 If frmPromptEditListBoxItem.ShowDialog("Add", "") = System.Windows.Forms.DialogResult.OK Then
@@ -508,8 +508,8 @@ Public Class frmInspectionDetails
                     Exit Select
                 End If
                 If frmPromptEditListBoxItem.ShowDialog("Edit", ctrl.SelectedItem.ToString) = System.Windows.Forms.DialogResult.OK Then
-                    x = ctrl.SelectedIndex
-                    ctrl.Items(x) = frmPromptEditListBoxItem.txtListBoxItem.Text
+                    iIndex = ctrl.SelectedIndex
+                    ctrl.Items(iIndex) = frmPromptEditListBoxItem.txtListBoxItem.Text
                 End If
                 frmPromptEditListBoxItem.Dispose()
 
@@ -523,10 +523,10 @@ Public Class frmInspectionDetails
 
                 If IsNothing(ctrl.SelectedItem) = False Then
                     ' Removed by position, so of two equal notes the selected one goes.
-                    ctrl.Items.RemoveAt(x)
-                    ' Removing at x keeps the numbers list the same length as the notes before the
+                    ctrl.Items.RemoveAt(iIndex)
+                    ' Removing at iIndex keeps the numbers list the same length as the notes before the
                     ' numbers are rebuilt.
-                    ctrl2.Items.RemoveAt(x)
+                    ctrl2.Items.RemoveAt(iIndex)
                 End If
 
                 i = Nothing
@@ -657,9 +657,9 @@ Public Class frmInspectionDetails
             ' contents move. Swapped items are stored back as strings.
             If startIndex <> -1 And moveToIndex <> -1 And moveToIndex <> startIndex Then
 
-                Dim toggle As String = lbNotes.Items(moveToIndex).ToString()
+                Dim tmpstr As String = lbNotes.Items(moveToIndex).ToString()
                 lbNotes.Items(moveToIndex) = lbNotes.Items(CInt(startIndex)).ToString()
-                lbNotes.Items(CInt(startIndex)) = toggle
+                lbNotes.Items(CInt(startIndex)) = tmpstr
                 startIndex = moveToIndex
             End If
         End If

@@ -47,11 +47,11 @@ Public Class frmInspectionPictures
     End Sub
 
     ''' <summary>
-    ''' Fills the ten slots from the rows of tblPicturesDataTable whose Section equals txt. It then
+    ''' Fills the ten slots from the rows of tblPicturesDataTable whose Section equals strSectionName. It then
     ''' shows the form modally and returns its DialogResult: OK after a Save that passes validation,
     ''' Cancel after Cancel or the title-bar close.
     ''' </summary>
-    Public Shadows Function ShowDialog(ByRef txt As String, ByRef tblPicturesDataTable As DataTable)
+    Public Shadows Function ShowDialog(ByRef strSectionName As String, ByRef tblPicturesDataTable As DataTable)
 
         ClearFormControls(Me)
 
@@ -70,7 +70,7 @@ Public Class frmInspectionPictures
 
         ' Must be assigned before MyBase.ShowDialog, because Load and the arrow handlers build the
         ' heading from it.
-        txtSectionName = txt
+        txtSectionName = strSectionName
 
         Dim i As Integer
         Dim PicID As String
@@ -1104,15 +1104,15 @@ Public Class frmInspectionPictures
     End Sub
 
     ''' <summary>
-    ''' Precondition: img names an existing, readable image file. Opening or decoding can throw,
+    ''' Precondition: strFileName names an existing, readable image file. Opening or decoding can throw,
     ''' e.g. for a non-image file picked under "All Files", and that exception reaches the calling
     ''' click handler.
     ''' </summary>
-    Private Sub ShowImagePreview1(ByVal img As String)
+    Private Sub ShowImagePreview1(ByVal strFileName As String)
 
         ' FileAccess.Read is enough to open read-only files. The image is copied into a bitmap of
         ' its own, because an image read from a stream needs that stream while it is shown.
-        Using fs As New IO.FileStream(img, IO.FileMode.Open, IO.FileAccess.Read)
+        Using fs As New IO.FileStream(strFileName, IO.FileMode.Open, IO.FileAccess.Read)
             picPreview1.Image = New Bitmap(Image.FromStream(fs))
         End Using
 
@@ -1121,9 +1121,9 @@ Public Class frmInspectionPictures
     ''' <summary>
     ''' Same as ShowImagePreview1, but for the second page's preview box.
     ''' </summary>
-    Private Sub ShowImagePreview2(ByVal img As String)
+    Private Sub ShowImagePreview2(ByVal strFileName As String)
 
-        Using fs As New IO.FileStream(img, IO.FileMode.Open, IO.FileAccess.Read)
+        Using fs As New IO.FileStream(strFileName, IO.FileMode.Open, IO.FileAccess.Read)
             picPreview2.Image = New Bitmap(Image.FromStream(fs))
         End Using
 

@@ -22,7 +22,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub AddInspectionDetailRecord()
         Dim cboCondition As UIComboBox
-        Dim lstboxTemp As ListBox
+        Dim lstboxNotes As ListBox
         Dim x As Integer
         ' Holds 31 slots (0 to 30), but only 0 to 29 are used, one for each LstBoxItem column.
         Dim sListBoxItems(30) As String
@@ -30,15 +30,15 @@ Partial Public Class frmMain
         Dim objCommand As OleDbCommand
         Dim myException As Exception
 
-        lstboxTemp = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("lstboxNotes"), ListBox)
+        lstboxNotes = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("lstboxNotes"), ListBox)
         ' Only the first 30 notes are saved and any beyond that are dropped. With an empty list
         ' the slots stay Nothing and become empty strings when bound below.
-        If lstboxTemp.Items.Count > 0 Then
+        If lstboxNotes.Items.Count > 0 Then
             For x = 0 To 29
-                If x >= lstboxTemp.Items.Count Then
+                If x >= lstboxNotes.Items.Count Then
                     sListBoxItems(x) = String.Empty
                 Else
-                    sListBoxItems(x) = CStr(lstboxTemp.Items.Item(x))
+                    sListBoxItems(x) = CStr(lstboxNotes.Items.Item(x))
                 End If
             Next
         End If
@@ -100,21 +100,21 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub UpdateInspectionDetailRecord()
         Dim cboCondition As UIComboBox
-        Dim lstboxTemp As ListBox
+        Dim lstboxNotes As ListBox
         Dim x As Integer
         Dim sListBoxItems(30) As String
         Dim objConnection As OleDbConnection
         Dim objCommand As OleDbCommand
         Dim myException As Exception
 
-        lstboxTemp = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("lstboxNotes"), ListBox)
+        lstboxNotes = CType(frmInspectionDetails.UiTab1.SelectedTab.Controls.Item("lstboxNotes"), ListBox)
 
-        If lstboxTemp.Items.Count > 0 Then
+        If lstboxNotes.Items.Count > 0 Then
             For x = 0 To 29
-                If x >= lstboxTemp.Items.Count Then
+                If x >= lstboxNotes.Items.Count Then
                     sListBoxItems(x) = String.Empty
                 Else
-                    sListBoxItems(x) = CStr(lstboxTemp.Items.Item(x))
+                    sListBoxItems(x) = CStr(lstboxNotes.Items.Item(x))
 
                 End If
             Next

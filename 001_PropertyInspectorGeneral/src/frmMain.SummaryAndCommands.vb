@@ -95,8 +95,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdOpenInspection_Click(ByVal sender As Object, ByVal e As Janus.Windows.Ribbon.CommandEventArgs) Handles cmdOpenInspection.Click
-        Dim lSQL As String
-        Dim dtrClient As OleDb.OleDbDataAdapter
+        Dim strSQL As String
+        Dim daClient As OleDb.OleDbDataAdapter
         Dim dtClient As DataTable
 
         If g_InspectionOpened Then
@@ -126,11 +126,11 @@ Partial Public Class frmMain
             btnSave2.Enabled = False
 
             '   Fill in additional info in the Status Bar
-            lSQL = "SELECT FirstName1,LastName1 FROM Clients WHERE ID=?"
-            dtrClient = New OleDb.OleDbDataAdapter(lSQL, My.Settings.PIGData1ConnectionString)
-            dtrClient.SelectCommand.Parameters.AddWithValue("@ID", g_SelectedClientID)
+            strSQL = "SELECT FirstName1,LastName1 FROM Clients WHERE ID=?"
+            daClient = New OleDb.OleDbDataAdapter(strSQL, My.Settings.PIGData1ConnectionString)
+            daClient.SelectCommand.Parameters.AddWithValue("@ID", g_SelectedClientID)
             dtClient = New DataTable
-            dtrClient.Fill(dtClient)
+            daClient.Fill(dtClient)
             ' Only the first matching client row is used; with no row the status bar reports the
             ' client as missing instead of failing.
             If dtClient.Rows.Count > 0 Then
@@ -138,7 +138,7 @@ Partial Public Class frmMain
             Else
                 StatusBar.Panels("Client").Text = " Client record not found!"
             End If
-            dtrClient.Dispose()
+            daClient.Dispose()
             dtClient.Dispose()
 
             StatusBar.Panels("Address").Text = " Address: " & g_OpenInspectionAddress

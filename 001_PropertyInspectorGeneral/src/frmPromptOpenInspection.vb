@@ -122,24 +122,24 @@ Public Class frmPromptOpenInspection
 
     End Sub
 
-    Public Sub DeleteInspectionDetail(ByVal Client As Long, ByVal Address1 As String)
+    Public Sub DeleteInspectionDetail(ByVal ClientID As Long, ByVal Address1 As String)
 
         Using dbConn As New OleDbConnection(My.Settings.PIGData1ConnectionString)
             ' OleDb binds parameters by position, not name, so each "?" takes the one value added
             ' next. ClientID is a Long, so concatenating it cannot inject text.
-            Dim cmdDeleteInspDetail As New OleDbCommand("DELETE * FROM InspDetail Where ClientID=" & Client & " AND Address1=?", dbConn)
+            Dim cmdDeleteInspDetail As New OleDbCommand("DELETE * FROM InspDetail Where ClientID=" & ClientID & " AND Address1=?", dbConn)
             cmdDeleteInspDetail.Parameters.AddWithValue("Address1", If(Address1, String.Empty))
             dbConn.Open()
             cmdDeleteInspDetail.CommandType = CommandType.Text
             cmdDeleteInspDetail.ExecuteNonQuery()
 
-            Dim cmdDeleteInspSummary As New OleDbCommand("DELETE * FROM InspSummary Where ClientID=" & Client & " AND Address1=?", dbConn)
+            Dim cmdDeleteInspSummary As New OleDbCommand("DELETE * FROM InspSummary Where ClientID=" & ClientID & " AND Address1=?", dbConn)
             cmdDeleteInspSummary.Parameters.AddWithValue("Address1", If(Address1, String.Empty))
             cmdDeleteInspSummary.CommandType = CommandType.Text
             cmdDeleteInspSummary.ExecuteNonQuery()
 
             ' This table names its column Address, not Address1, but it gets the same value.
-            Dim cmdDeleteFromPictures As New OleDbCommand("DELETE * FROM InspPictures Where ClientID=" & Client & " AND Address=?", dbConn)
+            Dim cmdDeleteFromPictures As New OleDbCommand("DELETE * FROM InspPictures Where ClientID=" & ClientID & " AND Address=?", dbConn)
             cmdDeleteFromPictures.Parameters.AddWithValue("Address", If(Address1, String.Empty))
             cmdDeleteFromPictures.CommandType = CommandType.Text
             cmdDeleteFromPictures.ExecuteNonQuery()

@@ -3,7 +3,7 @@ Public Class frmReportView
     Public bIsHiddenOnStartup As Boolean
     Public MyFNameExt As String
     Public strCalledFrom As String
-    Dim rptConnectionString As String
+    Dim rptDataSource As String
     Public Sub New()
         boReportDocument = New CrystalDecisions.CrystalReports.Engine.ReportDocument
         InitializeComponent()
@@ -94,15 +94,15 @@ Public Class frmReportView
             ' the same number.
             ReportRef = Int((100000 * Rnd()) + 1)
             'Extract the datasource connection string from the app.config file
-            rptConnectionString = Replace(Split((My.Settings.PIGData1ConnectionString), ";")(1), "Data Source=", "")
+            rptDataSource = Replace(Split((My.Settings.PIGData1ConnectionString), ";")(1), "Data Source=", "")
             ' A bare file name or a |DataDirectory| path is rebuilt under the startup folder, with
             ' the file name that follows the last "\".
-            If Not rptConnectionString.Contains("\") Or rptConnectionString.Contains("|DataDirectory|") Then
-                rptConnectionString = Application.StartupPath & "\" & Mid(rptConnectionString, InStrRev(rptConnectionString, "\") + 1)
+            If Not rptDataSource.Contains("\") Or rptDataSource.Contains("|DataDirectory|") Then
+                rptDataSource = Application.StartupPath & "\" & Mid(rptDataSource, InStrRev(rptDataSource, "\") + 1)
             End If
             Debug.Print(frmMain.g_ReportPath & MyFNameExt)
-            Debug.Print(rptConnectionString)
-            ' Must run after rptConnectionString is set, because ChangeConnectionInfo reads it for
+            Debug.Print(rptDataSource)
+            ' Must run after rptDataSource is set, because ChangeConnectionInfo reads it for
             ' every table.
             ChangeConnectionInfo(frmMain.g_ReportPath & MyFNameExt)
             SetupReportFormulaFields()
@@ -209,7 +209,7 @@ Public Class frmReportView
         End Try
     End Sub
     ''' <summary>
-    ''' Loads Report into boReportDocument, points every table at rptConnectionString, and then
+    ''' Loads Report into boReportDocument, points every table at rptDataSource, and then
     ''' returns the same document.
     ''' </summary>
     Public Function ChangeConnectionInfo(ByVal Report As String) As CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -222,7 +222,7 @@ Public Class frmReportView
         Dim properties As New CrystalDecisions.ReportAppServer.DataDefModel.PropertyBag
         Dim logonProps As New CrystalDecisions.ReportAppServer.DataDefModel.PropertyBag
 
-        logonProps.Add("Data Source", rptConnectionString)
+        logonProps.Add("Data Source", rptDataSource)
         logonProps.Add("Locale Identifier", "1033")
         logonProps.Add("Office Database Type", "Access")
         logonProps.Add("OLE DB Services", "-6")
@@ -233,7 +233,7 @@ Public Class frmReportView
         properties.Add("QE_DatabaseName", "")
         properties.Add("QE_DatabaseType", "OLE DB (ADO)")
         properties.Add("QE_LogonProperties", logonProps)
-        properties.Add("QE_ServerDescription", rptConnectionString)
+        properties.Add("QE_ServerDescription", rptDataSource)
         properties.Add("QE_SQLDB", "True")
         properties.Add("SSO Enabled", "False")
 
@@ -281,9 +281,9 @@ Public Class frmReportView
                     subReports = subreportObject.OpenSubreport(subreportObject.SubreportName)
                     For Each crTable1 As CrystalDecisions.CrystalReports.Engine.Table In subReports.Database.Tables
                         With myConnectionInfo
-                            .ServerName = rptConnectionString
+                            .ServerName = rptDataSource
                             ' ServerName and DatabaseName are both set to the database file path.
-                            .DatabaseName = rptConnectionString
+                            .DatabaseName = rptDataSource
                             .UserID = "Admin"
                             .Password = ""
                         End With

@@ -23,8 +23,8 @@ Public Class frmSectionEditor
     ''' Names are listed in the order the rows come back; SectionNumber is not read here.
     ''' </summary>
     Private Sub GetSections()
-        Dim msSQLS As String = "SELECT * FROM PropertySections"
-        Dim SQLAdapter As New System.Data.OleDb.OleDbDataAdapter(msSQLS, My.Settings.PIGData1ConnectionString)
+        Dim strSQL As String = "SELECT * FROM PropertySections"
+        Dim SQLAdapter As New System.Data.OleDb.OleDbDataAdapter(strSQL, My.Settings.PIGData1ConnectionString)
         Dim tblSQL As New DataTable
         Dim counter As Integer
 
@@ -42,12 +42,12 @@ Public Class frmSectionEditor
     End Sub
 
     ''' <summary>
-    ''' stringval must be "Add", "Edit" or "Delete". Any other value changes nothing.
+    ''' strAction must be "Add", "Edit" or "Delete". Any other value changes nothing.
     ''' </summary>
-    Public Function EditNodes(ByVal stringval As String)
+    Public Function EditListBoxItems(ByVal strAction As String)
         Dim i As Integer
         i = lstboxSections.SelectedIndex
-        Select Case stringval
+        Select Case strAction
             Case "Add"
                 If frmSectionEditorDetail.ShowDialog("Add") = DialogResult.OK Then
 
@@ -87,18 +87,18 @@ Public Class frmSectionEditor
     End Function
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Call EditNodes("Add")
+        Call EditListBoxItems("Add")
 
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        Call EditNodes("Edit")
+        Call EditListBoxItems("Edit")
 
 
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Call EditNodes("Delete")
+        Call EditListBoxItems("Delete")
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

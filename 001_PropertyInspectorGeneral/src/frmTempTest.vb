@@ -22,15 +22,15 @@ Public Class frmTempTest
     ''' Takes "Add", "Edit" or "Delete"; any other value does nothing. Add and Edit refuse empty
     ''' text, while Delete needs none. Always returns Nothing.
     ''' </summary>
-    Public Function EditListBoxItems(ByVal stringval As String) As Object
+    Public Function EditListBoxItems(ByVal strAction As String) As Object
         Dim idx As Integer = Nothing
-        If stringval <> "Delete" Then
+        If strAction <> "Delete" Then
             If txtListBoxText.Text.Length = 0 Then
                 MessageBox.Show("Please enter Section Text")
                 Exit Function
             End If
         End If
-        Select Case stringval
+        Select Case strAction
             Case "Add"
                 ' With no selection the text goes to the top; otherwise it goes in before the
                 ' selected row. ListBox2 uses the same index, so it needs at least that many rows.
@@ -57,12 +57,12 @@ Public Class frmTempTest
         End Select
     End Function
 
-    Private Sub lstboxItems1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstboxItems.MouseDown
+    Private Sub lstboxItems_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstboxItems.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.startIndex = Me.lstboxItems.IndexFromPoint(New Point(e.X, e.Y))
         End If
     End Sub
-    Private Sub lstboxItems1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstboxItems.MouseMove
+    Private Sub lstboxItems_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstboxItems.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim index As Integer = Me.lstboxItems.IndexFromPoint(New Point(e.X, e.Y))
 

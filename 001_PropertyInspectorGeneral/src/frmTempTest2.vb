@@ -27,12 +27,12 @@ Public Class frmTempTest2
 
     End Sub
 
-    Function EditListBoxItems(ByVal stringval As String, ByVal tbpSelected As String, ByVal ctrl As ListBox, ByVal ctrl2 As ListBox)
+    Function EditListBoxItems(ByVal strAction As String, ByVal tbpSelected As String, ByVal ctrl As ListBox, ByVal ctrl2 As ListBox)
 
         Dim iIndex As Integer = Nothing
         iIndex = ctrl.SelectedIndex
 
-        Select Case stringval
+        Select Case strAction
             Case "Add"
                 If frmPromptEditListBoxItem.ShowDialog("Add", ctrl.SelectedItem & "") = Windows.Forms.DialogResult.OK Then
                     ctrl.Items.Insert(ctrl.Items.Count, frmPromptEditListBoxItem.txtListBoxItem.Text)

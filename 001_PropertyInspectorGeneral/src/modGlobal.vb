@@ -50,12 +50,12 @@ Module modGlobal
         Return dataRow.Item(itemName)
 
     End Function
-    Public Function GetDBPathFromODBC(ByVal ODBCString As String) As String
-        Dim intPosition As Integer = InStr(ODBCString, "Data Source=", CompareMethod.Text) + 12
-        If ODBCString.Contains("|DataDirectory|") Then
+    Public Function GetDBPathFromConnectionString(ByVal ConnectionString As String) As String
+        Dim intPosition As Integer = InStr(ConnectionString, "Data Source=", CompareMethod.Text) + 12
+        If ConnectionString.Contains("|DataDirectory|") Then
             Return Application.StartupPath
         Else
-            Return New System.IO.FileInfo(Mid(ODBCString, intPosition, Len(ODBCString) - intPosition + 1)).DirectoryName
+            Return New System.IO.FileInfo(Mid(ConnectionString, intPosition, Len(ConnectionString) - intPosition + 1)).DirectoryName
         End If
 
 
