@@ -1,5 +1,5 @@
 ' Base of the inspection program's tests: a fresh data folder and the default main window left as a passed
-' licence check would leave it (its Load, which holds the check, is never run; see shared/DESIGN.md).
+' licence check would leave it (its Load, which holds the check, is never run).
 Imports System.Reflection
 Imports Janus.Windows.Ribbon
 Imports Property_Inspector_General

@@ -1,4 +1,4 @@
-' Setup and document control (issue 8): clients, company, conditions, sections, report template,
+' Setup and document control: clients, company, conditions, sections, report template,
 ' report texts, each from its ribbon command on the main window.
 Imports System.ComponentModel
 Imports System.Drawing
